@@ -1,0 +1,115 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class Analysis_Form
+    Inherits System.Windows.Forms.Form
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents SubFDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ClustersBindingSource1 As System.Windows.Forms.BindingSource
+    ''' <summary>
+    ''' This adapter is a different type from ClustersTableAdapter: this one belongs to
+    ''' Definitions_EnglishDataSet and the other to IPAdefsDataSet. Each fills only its own
+    ''' dataset's table, so the two are not interchangeable.
+    ''' </summary>
+    Friend WithEvents ClustersTableAdapter1 As PAL.Definitions_EnglishDataSetTableAdapters.ClustersTableAdapter
+    Friend WithEvents ClusterDataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents IDDataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents UtteranceSyllableDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TagetSyllableDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents UtteranceShapeDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TargetShapeDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PositionDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CompleteUtteranceDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CompleteTargetDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents HarmonyTypeDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents EpenthesisDeletionDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents UtteranceSyllableDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TagetSyllableDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents UtteranceShapeDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TargetShapeDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PositionDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CompleteUtteranceDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CompleteTargetDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents HarmonyTypeDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents EpenthesisDeletionDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+
+    ''' <summary>
+    ''' These grids are Public and not WithEvents, so no Handles clause can target them; any event
+    ''' on them has to be wired with AddHandler.
+    ''' </summary>
+    Public AffricatesTable_ForSelectedLanguage1 As System.Windows.Forms.DataGridView
+    Public AffricatesTable_ForSelectedLanguage2 As System.Windows.Forms.DataGridView
+    ''' <summary>
+    ''' String fields start as Nothing, not as an empty string. Len and the &amp; operator treat
+    ''' Nothing as empty, but calling a String method on it throws NullReferenceException.
+    ''' </summary>
+    Public FilteredCV As String
+    ''' <summary>
+    ''' Integer fields start at 0, and DataGridView row indices are zero-based, so when these serve
+    ''' as row indices a 0 names the first row rather than meaning unset.
+    ''' </summary>
+    Public RowNo15 As Integer
+    Public RowNo16 As Integer
+    ''' <summary>
+    ''' This field is Public, so code outside the form can read or overwrite it, and its value stays
+    ''' until it is set again.
+    ''' </summary>
+    Public syllables As Integer
+    Public Value1 As String
+    Public BoundaryCount As Integer
+    Private Utterance_BoundaryCounter_2 As String
+    Public RowNo17 As Integer
+    Public TargetPhoneme As String
+    Public StartCharPos As Integer
+    Public CV_Value5 As String
+    Private TargetWord_GetCV_Value_2 As String
+    Private IllegalSyllableShape As String
+    Private TargetCV_Value As String
+    Private IllegalSyllableRowNumber As Integer
+    Private TargetSyllable As String
+    Private TargetSyllable_SyllableExtractor As String
+    Private UtteranceSyllable_SyllableExtractor As String
+    Private Word_FilterDipthongs_2 As String
+    Private FilteredWord As String
+    Private TargetandUtteranceDefined_TrueFalse As Boolean
+    Private RowNumber_ClusterFilter As Integer
+    Private TargetSyllable_ClusterFilter As String
+    Private UtteranceSyllable_ClusterFilter As String
+    ''' <summary>
+    ''' A local variable named word in any method of this class hides this field; the field is then
+    ''' reachable only as Me.Word.
+    ''' </summary>
+    Private Word As String
+    Private PositionofVowel As Integer
+    Private PositionofFirstVowel As Integer
+    Private PositionofSecondVowel As Integer
+    Private PositionofPrecedingVowel As Integer
+    Private PositionofFollowingVowel As Integer
+    Private DistanceBetweenVowels As Integer
+    ''' <summary>
+    ''' DataGridView is a class, so this field holds a reference to an existing grid, not a copy.
+    ''' Rows edited through it change that grid as it is shown.
+    ''' </summary>
+    Private CurrentDatagridview As System.Windows.Forms.DataGridView
+    Private Syllable_SyllableShape As String
+    Private Onset As String
+    Private TargetCluster As String
+    Private ClusterElements As Integer
+    Private ClusterMatchFound As Boolean
+    ''' <summary>
+    ''' This field points at an existing grid in the same way as CurrentDatagridview.
+    ''' </summary>
+    Private CurrentDataGridView_OrderedRuleList As System.Windows.Forms.DataGridView
+    Private ColumnNumber_CurrentDataTable As Integer
+    Private ColumnNumber_FilterRuleList As Integer
+    Private Character_GetCharLength As String
+    Private CharLength As Integer
+    Private CurrentPosition As Integer
+    Private MatchFound_MatchFoundinSyllable As Boolean
+    Private Target_MatchPhonemeInSyllable As String
+    Private Utterance_MatchPhonemeInSyllable As String
+    Private InitialPosition As Boolean
+    Private SyllableBoundariesDefined As Boolean
+    Private Word_CheckIfSyllableBoundariesDefined As String
+End Class

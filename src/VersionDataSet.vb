@@ -1,0 +1,6 @@
+Partial Class VersionDataSet
+
+    Partial Public Class VersionDataTable
+    End Class
+
+End Class

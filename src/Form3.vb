@@ -15,6 +15,8 @@ Public Class Form3
     Public OriginalPanelStatsPanel As Point
     ' The word list now in DataGridView1 takes its values from these speech sample columns.
     Dim WordListSourceColumns() As Integer
+    ' The rows of the statistics table, headers first, as TableLayoutPanel1 draws them.
+    Friend StatisticsRows As New ArrayList
 
     ''' <summary>
     ''' The Consonant, Vowel and Cluster Repertoires. A consonant or vowel is listed when it belongs
@@ -59,35 +61,51 @@ Public Class Form3
 
     ''' <summary>
     ''' The statistics table in TableLayoutPanel1: class, number, frequency and descriptive label of
-    ''' each row of StatisticsDataGridView. Form8 prints its own "Statistics" caption above it.
+    ''' each row of StatisticsDataGridView, under a row of headers. The table draws its cells' text
+    ''' itself (CellPaint), so that the image Form8 takes of it with DrawToBitmap holds the text on
+    ''' every platform; Form8 prints its own "Statistics" caption above it.
     ''' </summary>
     Public Sub Statistics_Analyses()
-        Dim Rows As New ArrayList
+        StatisticsRows = New ArrayList
+        StatisticsRows.Add(New String() {"Class", "Number", "Frequency", "Descriptive"})
         For Each StatisticsRow As DataGridViewRow In Analysis_Form.StatisticsDataGridView.Rows
             If Not StatisticsRow.IsNewRow Then
-                Rows.Add(RowText(StatisticsRow, 0, 1, 2, 3))
+                StatisticsRows.Add(RowText(StatisticsRow, 0, 1, 2, 3))
             End If
         Next
 
         TableLayoutPanel1.SuspendLayout()
-        Do While TableLayoutPanel1.Controls.Count > 0
-            TableLayoutPanel1.Controls(0).Dispose()
-        Loop
-        TableLayoutPanel1.RowStyles.Clear()
-        TableLayoutPanel1.RowCount = Rows.Count + 1
-        Dim Headers() As String = {"Class", "Number", "Frequency", "Descriptive"}
+        TableLayoutPanel1.ColumnStyles.Clear()
         For Column As Integer = 0 To 3
-            TableLayoutPanel1.Controls.Add(NewLabel(Headers(Column), True), Column, 0)
-        Next
-        For Row As Integer = 0 To Rows.Count - 1
-            For Column As Integer = 0 To 3
-                TableLayoutPanel1.Controls.Add(NewLabel(CType(Rows(Row), String())(Column), False), Column, Row + 1)
+            Dim Widest As Integer = 0
+            For Each Cells() As String In StatisticsRows
+                Widest = Math.Max(Widest, TextRenderer.MeasureText(Cells(Column), StatisticsFont(True)).Width)
             Next
+            TableLayoutPanel1.ColumnStyles.Add(New ColumnStyle(SizeType.Absolute, Widest + 12))
+        Next
+        TableLayoutPanel1.RowStyles.Clear()
+        TableLayoutPanel1.RowCount = StatisticsRows.Count
+        For Row As Integer = 0 To StatisticsRows.Count - 1
+            TableLayoutPanel1.RowStyles.Add(New RowStyle(SizeType.Absolute, 22))
         Next
         TableLayoutPanel1.ResumeLayout()
+        TableLayoutPanel1.Invalidate()
         Panel20.AutoScrollPosition = New Point(0, 0)
         OriginalPanelStatsPanel = Panel20.AutoScrollPosition
     End Sub
+
+    Private Sub TableLayoutPanel1_CellPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.TableLayoutCellPaintEventArgs) Handles TableLayoutPanel1.CellPaint
+        If e.Row < StatisticsRows.Count And e.Column < 4 Then
+            TextRenderer.DrawText(e.Graphics, CType(StatisticsRows(e.Row), String())(e.Column), StatisticsFont(e.Row = 0), New Point(e.CellBounds.X + 5, e.CellBounds.Y + 3), Color.Black)
+        End If
+    End Sub
+
+    Private Function StatisticsFont(ByVal Header As Boolean) As Font
+        If Not Header Then Return TableLayoutPanel1.Font
+        If StatisticsHeaderFont Is Nothing Then StatisticsHeaderFont = New Font(TableLayoutPanel1.Font, FontStyle.Bold)
+        Return StatisticsHeaderFont
+    End Function
+    Dim StatisticsHeaderFont As Font
 
     ''' <summary>
     ''' Each phoneme with a substitution and its initial, medial and final substitutions (IPA

@@ -17,6 +17,7 @@ Public Class Form3
     Dim WordListSourceColumns() As Integer
     ' The rows of the statistics table, headers first, as TableLayoutPanel1 draws them.
     Friend StatisticsRows As New ArrayList
+    Dim StatisticsHeaderFont As Font
 
     ''' <summary>
     ''' The Consonant, Vowel and Cluster Repertoires. A consonant or vowel is listed when it belongs
@@ -105,7 +106,6 @@ Public Class Form3
         If StatisticsHeaderFont Is Nothing Then StatisticsHeaderFont = New Font(TableLayoutPanel1.Font, FontStyle.Bold)
         Return StatisticsHeaderFont
     End Function
-    Dim StatisticsHeaderFont As Font
 
     ''' <summary>
     ''' Each phoneme with a substitution and its initial, medial and final substitutions (IPA

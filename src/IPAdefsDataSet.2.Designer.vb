@@ -324,7 +324,7 @@ Partial Public Class IPAdefsDataSet
             Me.columnInstances.MaxLength = 50
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
-            Me.columnID.MaxLength = 50
+            Me.columnID.AutoIncrement = true
             Me.columnInitial.MaxLength = 50
             Me.columnFinal.MaxLength = 50
             Me.columnSub_I.MaxLength = 50

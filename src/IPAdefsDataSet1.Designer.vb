@@ -362,7 +362,7 @@ Partial Public Class IPAdefsDataSet
             Me.columnF.MaxLength = 50
             Me.columnID.AllowDBNull = false
             Me.columnID.Unique = true
-            Me.columnID.MaxLength = 50
+            Me.columnID.AutoIncrement = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

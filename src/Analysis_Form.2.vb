@@ -68,6 +68,7 @@ Partial Public Class Analysis_Form
 
     Public Sub New()
         InitializeComponent()
+        PassListChangesAsResets(Me.components)
     End Sub
 
     'Form overrides dispose to clean up the component list.

@@ -66,7 +66,7 @@ Partial Public Class Analysis_Form
         Me.IPAdefsDataSet.Clusters.Rows.Clear()
         ClustersDataGridView.Update()
         ' Minus one skips the grid's new-row placeholder.
-        Dim rowcount As Integer = LangDefs_ClustersDataGridView.Rows.GetRowCount(DataGridViewElementStates.None) - 1
+        Dim rowcount As Integer = LangDefs_ClustersDataGridView.Rows.Count - 1
 
 
         Dim i As Integer = 0

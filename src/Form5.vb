@@ -14,7 +14,7 @@ Public Class Form5
     ''' </summary>
     Public Sub FillDataFields()
         'finds the current number of rows in the data table
-        Dim NumberofRows As Integer = Analysis_Form.Client_InfoDataGridView.Rows.GetRowCount(DataGridViewElementStates.None)
+        Dim NumberofRows As Integer = Analysis_Form.Client_InfoDataGridView.Rows.Count
         ' Show then Hide runs Analysis_Form's load and setup while keeping it off screen, so its
         ' grid can be used from here.
         Analysis_Form.Show()

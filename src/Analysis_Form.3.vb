@@ -14,15 +14,15 @@ Partial Public Class Analysis_Form
         If FilesSave.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             ' Writes the whole dataset with its schema so ReadSchema on open can rebuild the
             ' tables and column types.
-            Me.IPAdefsDataSet.WriteXml(FilesSave.FileName, System.Data.XmlWriteMode.WriteSchema)
+            Form1.SaveFile(FilesSave.FileName)
         End If
     End Sub
     Public Sub Form4Openfile()
         Dim filesOpen As New OpenFileDialog
         filesOpen.Filter = "XML|*.xml"
         If filesOpen.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-            ' Reads into the current dataset without clearing it first.
-            Me.IPAdefsDataSet.ReadXml(filesOpen.FileName, System.Data.XmlReadMode.ReadSchema)
+            ' Form1 reads it in place of the work it held.
+            Form1.OpenFile(filesOpen.FileName)
         End If
     End Sub
     Public Sub IPA_DefsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -41,7 +41,7 @@ Public Class ErrorChecker
     Public Sub TargetandUtteranceDefined_ErrorChecker()
         Dim NumberOfRows As Integer
         Dim EndMeNow2 As Boolean
-        NumberOfRows = Form1.DataGridView1.Rows.GetRowCount(DataGridViewElementStates.None) - 1
+        NumberOfRows = Form1.DataGridView1.Rows.Count - 1
         EndMeNow2 = False
         While EndMeNow2 = False
             UtteranceNotDefined = False
@@ -131,7 +131,7 @@ Public Class ErrorChecker
     Private Sub CheckForNonIPAChars_ErrorChecker()
         Dim NumberOfRows As Integer
         Dim EndMeNow2 As Boolean
-        NumberOfRows = Form1.DataGridView1.Rows.GetRowCount(DataGridViewElementStates.None) - 1
+        NumberOfRows = Form1.DataGridView1.Rows.Count - 1
         EndMeNow2 = False
         While EndMeNow2 = False
             ' Column 0 is scanned down the rows first, then column 1 from row 0. currentRow is
@@ -276,7 +276,7 @@ Public Class ErrorChecker
         Dim NumberOfRows As Integer
         Dim EndMeNow1 As Boolean
         ' The scan ends on a match or at the last row index, so the table needs at least one row.
-        NumberOfRows = Analysis_Form.IPA_DefsDataGridView.Rows.GetRowCount(DataGridViewElementStates.None) - 1
+        NumberOfRows = Analysis_Form.IPA_DefsDataGridView.Rows.Count - 1
         EndMeNow1 = False
         While EndMeNow1 = False
             ' The whole cell value is compared to one character, so a table entry longer than one

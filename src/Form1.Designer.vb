@@ -75,7 +75,7 @@ Partial Class Form1
         Me.DataGridView1.Location = New System.Drawing.Point(0, 44)
         Me.DataGridView1.Name = "DataGridView1"
         Me.DataGridView1.RowHeadersWidth = 55
-        Me.DataGridView1.Size = New System.Drawing.Size(624, 497)
+        Me.DataGridView1.Size = New System.Drawing.Size(544, 497)
         Me.DataGridView1.TabIndex = 0
         '
         'UtteranceDataGridViewTextBoxColumn
@@ -289,10 +289,10 @@ Partial Class Form1
         '
         Me.KeyMapLabel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.KeyMapLabel.Dock = System.Windows.Forms.DockStyle.Right
-        Me.KeyMapLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.KeyMapLabel.Location = New System.Drawing.Point(624, 44)
+        Me.KeyMapLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.KeyMapLabel.Location = New System.Drawing.Point(544, 44)
         Me.KeyMapLabel.Name = "KeyMapLabel"
-        Me.KeyMapLabel.Size = New System.Drawing.Size(160, 497)
+        Me.KeyMapLabel.Size = New System.Drawing.Size(240, 497)
         Me.KeyMapLabel.TabIndex = 4
         '
         'Form1

@@ -23,11 +23,16 @@ Public Class Form1
     ''' </summary>
     Public SettingsFile As String = IO.Path.Combine(ApplicationPath, "Settings.txt")
     ''' <summary>
-    ''' The IPA typing assistant's key map: Shift + KeyLetters(i) enters KeySymbols(i), the IPA
-    ''' symbols of the definitions that a keyboard lacks.
+    ''' The IPA typing assistant's key map: Shift + a letter enters the first symbol of the letter,
+    ''' and the same key again puts the next one in its place. Together they are the symbols of the
+    ''' IPA definitions that a keyboard lacks (diacritics follow the letters they belong to by name).
     ''' </summary>
-    Public Const KeyLetters As String = "ACDEFINOQRSTUVXZ"
-    Public Const KeySymbols As String = "ɑæðɛɾɪŋɔʔɹʃθʊʌəʒ"
+    Public ReadOnly KeySymbols() As String = {"æɑɐɒ" & ChrW(&H33A) & ChrW(&H31F), "βɓʙ" & ChrW(&H324), "çɕ" & ChrW(&H330) & ChrW(&H308) & ChrW(&H33D), _
+        "ðɖɗ" & ChrW(&H32A) & ChrW(&H31E), "ɛəɜɘɞ", "ɾⱱ", "ɡɣɢɠʛˠ", "ħɦɥʜɧʰ", "ɪɨ", "ʝɟʄʲ", "ʘǀǃǂǁ", "ɫɬɮɭʎʟˡ" & ChrW(&H33B) & ChrW(&H33C), "ɱɯɰ", _
+        "ŋɲɳɴⁿ" & ChrW(&H303), "ɔøɵœɶɤ" & ChrW(&H339) & ChrW(&H31C), "ɸ", "ʔʕʡʢˤʼ", "ɹɚɝɻɽʀʁɺ˞" & ChrW(&H320), "ʃʂˈˌ" & ChrW(&H329) & ChrW(&H32F), _
+        "θʈ" & ChrW(&H361) & ChrW(&H35C) & ChrW(&H318) & ChrW(&H319), "ʊʉ" & ChrW(&H31D) & ChrW(&H31A), "ʌʋ" & ChrW(&H325) & ChrW(&H30A) & ChrW(&H32C), "ʍʷ", "χːˑ" & ChrW(&H306), "ʏ", "ʒʐʑ"}
+    ''' <summary>The Shift + letter key typed last into the grid, Nothing after any other key.</summary>
+    Private LastIPAKey As Char
 
     Public Sub New()
         ' This call is required by the Windows Form Designer.
@@ -37,8 +42,13 @@ Public Class Form1
         AddHandler IPAdefsDataSet.Speech_Sample.TableCleared, AddressOf Speech_Sample_TableCleared
         ' The settings are read at once, so the Setting_ members serve from the start.
         LoadSettings()
-        For i = 0 To KeyLetters.Length - 1
-            KeyMapLabel.Text &= "Shift+" & KeyLetters(i) & "   " & KeySymbols(i) & vbCrLf
+        For i = 0 To 25
+            KeyMapLabel.Text &= "Shift+" & ChrW(AscW("A"c) + i) & " "
+            For Each symbol As Char In KeySymbols(i)
+                ' A diacritic is shown on a dotted circle.
+                KeyMapLabel.Text &= " " & If(Char.GetUnicodeCategory(symbol) = Globalization.UnicodeCategory.NonSpacingMark, ChrW(&H25CC), "") & symbol
+            Next
+            KeyMapLabel.Text &= vbCrLf
         Next
     End Sub
 
@@ -380,17 +390,30 @@ Public Class Form1
 
 #Region "IPA typing assistant"
     Private Sub DataGridView1_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles DataGridView1.EditingControlShowing
+        LastIPAKey = Nothing
         RemoveHandler e.Control.KeyPress, AddressOf TypeIPA
         AddHandler e.Control.KeyPress, AddressOf TypeIPA
     End Sub
 
-    ''' <summary>While the assistant is on, Shift + a letter of the key map enters its IPA symbol.</summary>
+    ''' <summary>
+    ''' While the assistant is on, Shift + a letter enters the first symbol of its letter; the same
+    ''' key again replaces the symbol just entered with the letter's next one, round to the first.
+    ''' </summary>
     Private Sub TypeIPA(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        Dim i As Integer = KeyLetters.IndexOf(e.KeyChar)
-        If i >= 0 And Setting_EnableIPATypingAssistant Then
-            CType(sender, TextBox).SelectedText = KeySymbols(i)
-            e.Handled = True
+        If e.KeyChar < "A"c Or e.KeyChar > "Z"c Or Not Setting_EnableIPATypingAssistant Then
+            LastIPAKey = Nothing
+            Return
         End If
+        Dim box As TextBox = CType(sender, TextBox)
+        Dim symbols As String = KeySymbols(AscW(e.KeyChar) - AscW("A"c))
+        Dim n As Integer = 0
+        If e.KeyChar = LastIPAKey And box.SelectionStart > 0 Then
+            n = (symbols.IndexOf(box.Text(box.SelectionStart - 1)) + 1) Mod symbols.Length
+            box.Select(box.SelectionStart - 1, 1)
+        End If
+        box.SelectedText = symbols(n)
+        LastIPAKey = e.KeyChar
+        e.Handled = True
     End Sub
 #End Region
 
@@ -411,7 +434,7 @@ Public Class Form1
     ''' <summary>Analyses the sample: IPA_Values ends by showing the report (Form3).</summary>
     Public Sub Analysis()
         DataGridView1.EndEdit()
-        noRows = DataGridView1.Rows.GetRowCount(DataGridViewElementStates.None)
+        noRows = DataGridView1.Rows.Count
         Language_Selected = "English"
         SyllableBoundariesDefined = False
         For i = 0 To noRows - 1

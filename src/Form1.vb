@@ -23,9 +23,9 @@ Public Class Form1
     ''' </summary>
     Public SettingsFile As String = IO.Path.Combine(ApplicationPath, "Settings.txt")
     ''' <summary>
-    ''' The IPA typing assistant's key map: Shift + a letter enters the first symbol of the letter,
-    ''' and the same key again puts the next one in its place. Together they are the symbols of the
-    ''' IPA definitions that a keyboard lacks (diacritics follow the letters they belong to by name).
+    ''' The IPA typing assistant's key map, a string for each letter A to Z: Shift + a letter enters
+    ''' the first symbol of its string, and the same key again the next one in its place. Together
+    ''' they are the IPA definitions a keyboard lacks (diacritics go with the letters of their names).
     ''' </summary>
     Public ReadOnly KeySymbols() As String = {"æɑɐɒ" & ChrW(&H33A) & ChrW(&H31F), "βɓʙ" & ChrW(&H324), "çɕ" & ChrW(&H330) & ChrW(&H308) & ChrW(&H33D), _
         "ðɖɗ" & ChrW(&H32A) & ChrW(&H31E), "ɛəɜɘɞ", "ɾⱱ", "ɡɣɢɠʛˠ", "ħɦɥʜɧʰ", "ɪɨ", "ʝɟʄʲ", "ʘǀǃǂǁ", "ɫɬɮɭʎʟˡ" & ChrW(&H33B) & ChrW(&H33C), "ɱɯɰ", _

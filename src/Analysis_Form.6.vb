@@ -493,9 +493,11 @@ Partial Public Class Analysis_Form
         '////////////////////////////////////////////////////////////
         Dim P As Char
         Syllable_SyllableShape = ""
+        StartCharPos = 1
         For Each P In TargetWord_GetCV_Value_2
             GetCV_Value_2()
             Syllable_SyllableShape = Syllable_SyllableShape + CV_Value5
+            StartCharPos += 1
         Next P
     End Sub
     ''' <summary>

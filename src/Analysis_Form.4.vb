@@ -23,7 +23,7 @@ Partial Public Class Analysis_Form
         'Will count the instances of each cluster in a word
         'The word-initial clullsters will be given first priority and checked first
 
-        noRows1 = ClustersDataGridView.Rows.GetRowCount(DataGridViewElementStates.None)
+        noRows1 = ClustersDataGridView.Rows.Count
 
         indexword = 0
         Dim WordPointer As Integer = 0
@@ -103,7 +103,7 @@ Partial Public Class Analysis_Form
         ' subtracts the unadjusted counts of the rows below it.
         matchfound = False 'Let's start with a clean slate and while no match has been found yet, matchfound = false
 
-        q = ClustersDataGridView.Rows.GetRowCount(DataGridViewElementStates.None)
+        q = ClustersDataGridView.Rows.Count
 
         Dim CountPointer As Integer = 0
         Dim secondpointer As Integer = 0
@@ -185,7 +185,7 @@ Partial Public Class Analysis_Form
         Dim counter As Integer
         Dim Rowcounter As Integer
         Dim noRows As Integer
-        noRows = Form1.DataGridView1.Rows.GetRowCount(DataGridViewElementStates.None) - 1
+        noRows = Form1.DataGridView1.Rows.Count - 1
         counter = 0
         Rowcounter = 0 'Reset pointer
         TempDataGridView.Rows.Clear()
@@ -218,7 +218,7 @@ Partial Public Class Analysis_Form
         Dim counter As Integer
         Dim Rowcounter As Integer
         Dim noRows As Integer
-        noRows = Form1.DataGridView1.Rows.GetRowCount(DataGridViewElementStates.None) - 1
+        noRows = Form1.DataGridView1.Rows.Count - 1
         counter = 0
         Rowcounter = 0 'Reset pointer
 
@@ -249,7 +249,7 @@ Partial Public Class Analysis_Form
         Dim Rowcounter As Integer
         Dim count As Integer
 
-        noRows = Form1.DataGridView1.Rows.GetRowCount(DataGridViewElementStates.None) - 1
+        noRows = Form1.DataGridView1.Rows.Count - 1
         ListCounter = 0
         Rowcounter = 0 'Reset pointer
 
@@ -307,6 +307,7 @@ Partial Public Class Analysis_Form
                                         Call FindPhonemeMatch()
                                         If ClusterMatchFound = False Then
                                             FilteredWord = Mid(FilteredWord, 1, PositionofFollowingVowel - 1) & "." & Mid(FilteredWord, PositionofFollowingVowel, Len(FilteredWord) - PositionofPrecedingVowel)
+                                            PositionofFollowingVowel = PositionofFollowingVowel + 1
 
                                         End If
 
@@ -320,6 +321,7 @@ Partial Public Class Analysis_Form
                                             If ClusterMatchFound = True Then GoTo Nextpair
 
                                             FilteredWord = Mid(FilteredWord, 1, PositionofFollowingVowel - 1) & "." & Mid(FilteredWord, PositionofFollowingVowel, Len(FilteredWord) - PositionofPrecedingVowel)
+                                            PositionofFollowingVowel = PositionofFollowingVowel + 1
 
 
                                         End If
@@ -340,6 +342,7 @@ Partial Public Class Analysis_Form
                                                     GoTo Nextpair
                                                 Else
                                                     FilteredWord = Mid(FilteredWord, 1, PositionofFollowingVowel - 1) & "." & Mid(FilteredWord, PositionofFollowingVowel, Len(FilteredWord) - PositionofPrecedingVowel)
+                                                    PositionofFollowingVowel = PositionofFollowingVowel + 1
 
                                                 End If
                                             End If
@@ -384,7 +387,7 @@ Nextrecord:
         Dim NextEntry As String
         Dim Counter As Integer = 0
         ClusterMatchFound = False
-        NInitialClustersRows = SelectedLanguage_Phonemes.Rows.GetRowCount(DataGridViewElementStates.None)
+        NInitialClustersRows = SelectedLanguage_Phonemes.Rows.Count
         PreferredPosition = ""
 
         ' The onset is the ClusterElements characters directly before the following vowel.
@@ -421,7 +424,7 @@ Nextrecord:
         'will thus be kept together. If no macth is found, the search for a possible two, three or one consonant match in the Vowel-Diphthong ... Language Phoneme file we are working with now.
         ClusterMatchFound = False
 
-        NInitialClustersRows = InitialClustersDataGridview.Rows.GetRowCount(DataGridViewElementStates.None)
+        NInitialClustersRows = InitialClustersDataGridview.Rows.Count
         Onset = Mid(FilteredWord, PositionofFollowingVowel - ClusterElements, ClusterElements)
 
 
@@ -550,8 +553,8 @@ Nextrecord:
         'then add print the total of time that that phoneme occurs in clusters in pos1 (pos1+1-(clustertotal+pos1-1)=difference)
         'When a consonant is at the same time in iniital, final and singleton position, the distance between the final cluster and the singelton is subtracted from th ecluster sum
 
-        noRows = IPA_DefsDataGridView.Rows.GetRowCount(DataGridViewElementStates.None)
-        noRows4 = ClustersDataGridView.Rows.GetRowCount(DataGridViewElementStates.None) '& find the number of initial clusters (rows) as loop variable
+        noRows = IPA_DefsDataGridView.Rows.Count
+        noRows4 = ClustersDataGridView.Rows.Count '& find the number of initial clusters (rows) as loop variable
         Dim test As String = ""
         indexword = 0 'Reset Pointer
         earlycount = 0
@@ -703,8 +706,8 @@ Nextrecord:
         w2 = ""
         charCount = 1
 
-        vListEntries = IPA_DefsDataGridView.Rows.GetRowCount(DataGridViewElementStates.None)
-        wListEntries = Form1.DataGridView1.Rows.GetRowCount(DataGridViewElementStates.None)
+        vListEntries = IPA_DefsDataGridView.Rows.Count
+        wListEntries = Form1.DataGridView1.Rows.Count
 
 
         For h = 1 To wListEntries - 1 'Going through the word list one word at a time and a two for loops = count of word length and count of characters and within that loop the first ir = total words analysed and second

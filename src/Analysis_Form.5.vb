@@ -19,7 +19,7 @@ Partial Public Class Analysis_Form
         Dim x2 As Integer = 1
         ' Loops run DataGridViewCount - 1 times from row 0, so the last grid row is never read.
         ' Statistics keeps the same rule.
-        DataGridViewCount = Form1.DataGridView1.Rows.GetRowCount(DataGridViewElementStates.None)
+        DataGridViewCount = Form1.DataGridView1.Rows.Count
 
         ' This first pass only totals the dots in every word, to choose one of the two branches
         ' below.
@@ -40,7 +40,7 @@ Partial Public Class Analysis_Form
             x1 += 1
         Next
 
-        MonoSyllablesRows = MonoSyllablesDataGridView.Rows.GetRowCount(DataGridViewElementStates.None)
+        MonoSyllablesRows = MonoSyllablesDataGridView.Rows.Count
 
         Dim match As Boolean = False
         ' When any word has dots, a word with n dots has n + 1 syllables. For example, "ba.na.na"
@@ -130,7 +130,7 @@ Partial Public Class Analysis_Form
         Dim DisplayMe, CountMe As String
         Dim SyllableNo As Integer
 
-        Dim DataGridViewCount As Integer = Form1.DataGridView1.Rows.GetRowCount(DataGridViewElementStates.None)
+        Dim DataGridViewCount As Integer = Form1.DataGridView1.Rows.Count
 
         RowNo15 = 0
         For Reading = 1 To DataGridViewCount - 1
@@ -198,6 +198,12 @@ Partial Public Class Analysis_Form
             RowNo15 += 1
         Next
 
+        InitialCCTotal = 0
+        InitialCCCTotal = 0
+        MedialCCTotal = 0
+        MedialCCCTotal = 0
+        FinalCCTotal = 0
+        FinalCCCTotal = 0
         RowNo15 = 0
         For Reading = 1 To DataGridViewCount - 1
             InitialCCTotal += Form1.DataGridView1.Rows(RowNo15).Cells(4).Value
@@ -243,6 +249,12 @@ Partial Public Class Analysis_Form
         TotalClusters = InitialCCTotal + InitialCCCTotal + MedialCCTotal + MedialCCCTotal + FinalCCTotal + FinalCCCTotal
         StatisticsDataGridView.Rows(19).Cells(1).Value = TotalClusters
 
+        FreqInitialCC = 0
+        FreqInitialCCC = 0
+        FreqMedialCC = 0
+        FreqMedialCCC = 0
+        FreqFinalCC = 0
+        FreqFinalCCC = 0
         ' The divisions are guarded because 0 / 0 gives NaN, which cannot be stored in a Decimal.
         If TotalClusters > 0 Then
             FreqInitialCC = InitialCCTotal / TotalClusters

@@ -10,7 +10,7 @@ Partial Public Class Analysis_Form
         '/////////////////////////////////////////////////////////////////
         'Counting and drawing the repeated syllables in multi-syllabic words in the main file
         '/////////////////////////////////////////////////////////////////
-        Dim DataGridView1RowCount As Integer = Form1.DataGridView1.Rows.GetRowCount(DataGridViewElementStates.None)
+        Dim DataGridView1RowCount As Integer = Form1.DataGridView1.Rows.Count
         Dim ConsonantHarmonyBinder As Integer
 
         '///////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////
@@ -197,9 +197,13 @@ Partial Public Class Analysis_Form
         StatisticsDataGridView.Rows(12).Cells(1).Value = NumberOfHarmonizedVowels_Inclusive
         StatisticsDataGridView.Rows(13).Cells(1).Value = NumberOfPreboundaryConsonants_Harmonized_Consonants
         StatisticsDataGridView.Rows(14).Cells(1).Value = ConsonantHarmonyBinder
-        ' The frequencies are recomputed only when their divisor is above zero; otherwise they
-        ' keep their earlier values. Example: 3 reduplications over 4 words gives 0.75, which
-        ' FormatPercent shows as a percentage.
+        ' The frequencies are computed only when their divisor is above zero; otherwise they are
+        ' 0. Example: 3 reduplications over 4 words gives 0.75, which FormatPercent shows as a
+        ' percentage.
+        FreqReduplicatedSyl = 0
+        FreqHarmonizedConsMultiSyl = 0
+        FreqHarmonizedVowel = 0
+        FreqHarmonizedConsMonoSyl = 0
         If MultiSyllabicWords > 0 Then
             FreqReduplicatedSyl = ReduplicationCounter_Total / MultiSyllabicWords
             FreqHarmonizedConsMultiSyl = NumberOfPreboundaryConsonants_Harmonized_Consonants / MultiSyllabicWords
@@ -433,7 +437,7 @@ Partial Public Class Analysis_Form
         Dim CurrentCharacter_1 As String
         Dim Phonemes As String
         Dim CharCounter As Integer
-        NumberOfRows_DefsTable = IPA_DefsDataGridView.Rows.GetRowCount(DataGridViewElementStates.None)
+        NumberOfRows_DefsTable = IPA_DefsDataGridView.Rows.Count
         Length_TargetWord = Len(TargetWord_GetCV_Value_2)
         CharCounter = 1
         CurrentCharacter_1 = Mid(TargetWord_GetCV_Value_2, StartCharPos, 1)
@@ -508,7 +512,7 @@ Partial Public Class Analysis_Form
         Dim Row As Integer
         Dim CurrentCharacter As String
         Dim Partial_Segment As String
-        SM_RowCount = StatisticsDataGridView.Rows.GetRowCount(DataGridViewElementStates.None)
+        SM_RowCount = StatisticsDataGridView.Rows.Count
         Row = 0
         For I = 1 To SM_RowCount - 1
             CurrentCharacter = StatisticsDataGridView.Rows(Row).Cells(2).Value
@@ -567,7 +571,7 @@ Partial Public Class Analysis_Form
         Dim TargetUtteranceBoundaryCount_c3 As Integer
         Dim UtteranceBoundaryCount_c3 As Integer
 
-        DataGridView1RowCount = Form1.DataGridView1.Rows.GetRowCount(DataGridViewElementStates.None) - 1
+        DataGridView1RowCount = Form1.DataGridView1.Rows.Count - 1
         RowNo4 = 0
         DeletionAndEpenthesis = 0
         UtteranceBoundaryCount_c3 = 0
@@ -609,10 +613,12 @@ Partial Public Class Analysis_Form
             RowNo4 = RowNo4 + 1
         Next RowNo1
 
+        Substitutions.AllowUserToAddRows = False
         For I = 1 To DeletionAndEpenthesis
             IPAdefsDataSet.Substitutions.Rows.Add()
             Substitutions.Update()
         Next I
+        Substitutions.AllowUserToAddRows = True
     End Sub
     ''' <summary>
     ''' Splits column 0, then column 1, of each usable row into one Substitutions row per syllable.
@@ -625,7 +631,7 @@ Partial Public Class Analysis_Form
         Dim RowNo As Integer = 0
         Dim RowNo12 As Integer = 0
         Dim ColNo As Integer = 0
-        DataGridView1RowCount = Form1.DataGridView1.Rows.GetRowCount(DataGridViewElementStates.None) - 1
+        DataGridView1RowCount = Form1.DataGridView1.Rows.Count - 1
         Sender = "SyllableExtractor1"
         For QQ = 1 To 2
             ' RowNo12 restarts at 0 on each pass, so the second-pass syllable of each word lands

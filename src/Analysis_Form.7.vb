@@ -328,8 +328,8 @@ Partial Public Class Analysis_Form
         RowNumberRuleList = 0
         ' Both counts drop by one, so the loops below stop before the last row of each grid and
         ' never read it.
-        RowCountRuleList = Rule_List.Rows.GetRowCount(DataGridViewElementStates.None) - 1
-        RowCountCurrentDatagridview = CurrentDataGridView_OrderedRuleList.Rows.GetRowCount(DataGridViewElementStates.None) - 1
+        RowCountRuleList = Rule_List.Rows.Count - 1
+        RowCountCurrentDatagridview = CurrentDataGridView_OrderedRuleList.Rows.Count - 1
         CounterThirdColumn = 1
         ' Pass 1 copies Rule_List column 1 into the starting column, pass 2 copies column 2 into
         ' the next, and pass 3 copies column 3 into the one after. For IPA definitions these are
@@ -375,9 +375,9 @@ Partial Public Class Analysis_Form
         Dim RowCounter, RowCounterIPA_DefsDataGridView, RowCounterClusters As Integer
         Dim PhonemeItemNotRequired As String
         RowCounter = 0
-        RowCounterIPA_DefsDataGridView = IPA_DefsDataGridView.Rows.GetRowCount(DataGridViewElementStates.None) - 1
-        RowCounterClusters = ClustersDataGridView.Rows.GetRowCount(DataGridViewElementStates.None) - 1
-        Dim RowCounterCurrentOrdered As Integer = CurrentDataGridView_OrderedRuleList.Rows.GetRowCount(DataGridViewElementStates.None) - 1
+        RowCounterIPA_DefsDataGridView = IPA_DefsDataGridView.Rows.Count - 1
+        RowCounterClusters = ClustersDataGridView.Rows.Count - 1
+        Dim RowCounterCurrentOrdered As Integer = CurrentDataGridView_OrderedRuleList.Rows.Count - 1
         Dim i, j As Integer
         Dim IKey As String
         Dim UtteranceItemCluster As String
@@ -458,7 +458,7 @@ Partial Public Class Analysis_Form
                     Dim counter As Integer = 0
                     Dim CounterAffricate As Integer = 0
                     Dim RowCounterAffricatesTable As Integer = 0
-                    RowCounterAffricatesTable = AffricatesTable.Rows.GetRowCount(DataGridViewElementStates.None)
+                    RowCounterAffricatesTable = AffricatesTable.Rows.Count
                     Dim FirstCharAffricateTable As String = ""
                     Dim AffricateSecondChar As String = ""
                     Dim AffricateFound As Boolean = False
@@ -589,8 +589,8 @@ Partial Public Class Analysis_Form
         Dim SelectedLanguage_SelectedLanguageTable As String
         Dim SelectedLanguage_IPADefs As String
         Dim jCounter As Integer = 0
-        SelectedLanguageTableRowCount = SelectedLanguage_Phonemes.Rows.GetRowCount(DataGridViewElementStates.None) - 1
-        RowCounterIPADefinitions = IPA_DefsDataGridView.Rows.GetRowCount(DataGridViewElementStates.None) - 1
+        SelectedLanguageTableRowCount = SelectedLanguage_Phonemes.Rows.Count - 1
+        RowCounterIPADefinitions = IPA_DefsDataGridView.Rows.Count - 1
         jCounter = 0
 
         Dim CounterSelectedLanguageSelectedLanguageTable As Integer = 0

@@ -186,9 +186,11 @@ Partial Public Class Analysis_Form
             ' Cells(13) must already hold this row's reduplication count from the first pass, so
             ' reduplicated pairs are not counted again as harmony. Example: with b marked C and a
             ' marked V in the table, "ba.ba" has one reduplication, one consonant match and one
-            ' vowel match, so Cells(11) and Cells(12) both get 1 - 1 = 0.
-            Form1.DataGridView1.Rows(RowNo17).Cells(11).Value = ConsonantHarmonyCounter_CV_Inclusive - Form1.DataGridView1.Rows(RowNo17).Cells(13).Value
-            Form1.DataGridView1.Rows(RowNo17).Cells(12).Value = ConsonantHarmonyCounter_V_Inclusive - Form1.DataGridView1.Rows(RowNo17).Cells(13).Value
+            ' vowel match, so Cells(11) and Cells(12) both get 1 - 1 = 0. Reduplications count
+            ' pairs of syllables and matches count positions, so "ba.ba.ba.ba" (6 pairs, 3 matches)
+            ' would go below 0; it gets 0.
+            Form1.DataGridView1.Rows(RowNo17).Cells(11).Value = Math.Max(0, ConsonantHarmonyCounter_CV_Inclusive - CInt(Form1.DataGridView1.Rows(RowNo17).Cells(13).Value))
+            Form1.DataGridView1.Rows(RowNo17).Cells(12).Value = Math.Max(0, ConsonantHarmonyCounter_V_Inclusive - CInt(Form1.DataGridView1.Rows(RowNo17).Cells(13).Value))
             RowNo17 = RowNo17 + 1
         Next Ry
         '//////////////////////////////////////////////////////////////

@@ -36,7 +36,6 @@ Partial Public Class Analysis_Form
     End Sub
     Public Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Call ShowNewRows(False)
         Me.Initial_Consonant_ClustersTableAdapter.Fill(Me.Definitions_EnglishDataSet.Initial_Consonant_Clusters)
         ' Forced to English just before the test, so the affricate and phoneme tables are always
         ' filled.
@@ -56,7 +55,6 @@ Partial Public Class Analysis_Form
         Me.MonoSyllablesTableAdapter.Fill(Me.IPAdefsDataSet.MonoSyllables)
         Me.StatisticsTableAdapter.Fill(Me.IPAdefsDataSet.Statistics)
         Me.IPA_DefsTableAdapter.Fill(Me.IPAdefsDataSet.IPA_Defs)
-        Call ShowNewRows(True)
         ' Runs after the fills above so the language cluster grid it copies from already has rows.
         Call FillClustersTable()
 
@@ -66,7 +64,6 @@ Partial Public Class Analysis_Form
 
         ' Cleared first so repeated calls replace rows instead of appending.
         Me.IPAdefsDataSet.Clusters.Rows.Clear()
-        ClustersDataGridView.AllowUserToAddRows = False
         ClustersDataGridView.Update()
         ' Minus one skips the grid's new-row placeholder.
         Dim rowcount As Integer = LangDefs_ClustersDataGridView.Rows.Count - 1
@@ -86,7 +83,6 @@ Partial Public Class Analysis_Form
             ClustersDataGridView.Rows(i).Cells(0).Value = LangDefs_ClustersDataGridView.Rows(i).Cells(0).Value
             i = i + 1
         Next
-        ClustersDataGridView.AllowUserToAddRows = True
     End Sub
     Public Sub IPA_DefsBindingNavigatorSaveItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Validate()

@@ -615,12 +615,10 @@ Partial Public Class Analysis_Form
             RowNo4 = RowNo4 + 1
         Next RowNo1
 
-        Substitutions.AllowUserToAddRows = False
         For I = 1 To DeletionAndEpenthesis
             IPAdefsDataSet.Substitutions.Rows.Add()
             Substitutions.Update()
         Next I
-        Substitutions.AllowUserToAddRows = True
     End Sub
     ''' <summary>
     ''' Splits column 0, then column 1, of each usable row into one Substitutions row per syllable.

@@ -73,7 +73,6 @@ Partial Public Class Analysis_Form
         Dim DeletionEpenthesis, Position As String
         Dim UtteranceSyllables(), TargetSyllables() As String
         Dim UtteranceSyllable, TargetSyllable_2 As Object
-        DeletionEpenthesis_Substitutions.AllowUserToAddRows = False
         For RowNo1 = 1 To DataGridView1RowCount
             RowNo18 = RowNo
             TargetandUtteranceDefined()
@@ -103,7 +102,6 @@ Partial Public Class Analysis_Form
             End If
             RowNo = RowNo + 1
         Next RowNo1
-        DeletionEpenthesis_Substitutions.AllowUserToAddRows = True
     End Sub
 
     ''' <summary>
@@ -132,7 +130,6 @@ Partial Public Class Analysis_Form
         Dim TargetPhonemes(), UtterancePhonemes() As String
         Dim PreviousCV, Position As String
         Dim ColNo As Integer
-        Rule_List.AllowUserToAddRows = False
         RowNumber_CompareTargetandUtterance = 0
         For RowNo1 = 1 To RowCount
             If TypeName(CurrentDatagridview.Rows(RowNumber_CompareTargetandUtterance).Cells(0).Value) <> "DBNull" And TypeName(CurrentDatagridview.Rows(RowNumber_CompareTargetandUtterance).Cells(1).Value) <> "DBNull" Then
@@ -181,21 +178,6 @@ Partial Public Class Analysis_Form
                 End If
             End If
             RowNumber_CompareTargetandUtterance += 1
-        Next
-        Rule_List.AllowUserToAddRows = True
-    End Sub
-
-    ''' <summary>
-    ''' Hides (False) or shows again (True) the new row of every grid of the form. Under Mono, a
-    ''' bound grid showing only its new row takes the first row added to its empty table for a row
-    ''' the user starts there, and from then on shows one row fewer than its table; with its new
-    ''' row hidden while its table is filled, it shows every row.
-    ''' </summary>
-    Public Sub ShowNewRows(ByVal Show As Boolean)
-        For Each Page As TabPage In TabControl1.TabPages
-            For Each Grid As DataGridView In Page.Controls.OfType(Of DataGridView)()
-                Grid.AllowUserToAddRows = Show
-            Next
         Next
     End Sub
 End Class

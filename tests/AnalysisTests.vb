@@ -20,13 +20,10 @@ Public Class AnalysisTests
     Private Shared Sub Analyse(ByVal ParamArray pairs As String())
         Main.Show()
         Dim sample As DataTable = Main.IPAdefsDataSet.Tables("Speech_Sample")
-        ' Under Mono a bound grid showing only its new row loses the first row added to its table.
-        Main.DataGridView1.AllowUserToAddRows = False
         sample.Clear()
         For i As Integer = 0 To pairs.Length - 1 Step 2
             sample.Rows.Add(pairs(i), pairs(i + 1))
         Next
-        Main.DataGridView1.AllowUserToAddRows = True
         Main.Analysis()
     End Sub
 

@@ -27,6 +27,11 @@ Public Class AnalysisTests
         Main.Analysis()
     End Sub
 
+    <TearDown>
+    Public Sub EmptyTheSample()
+        Main.NewSample()
+    End Sub
+
     ''' <summary>Column col of the first row of grid whose column 0 holds key.</summary>
     Private Shared Function Cell(ByVal grid As DataGridView, ByVal key As String, ByVal col As Integer) As String
         For Each row As DataGridViewRow In grid.Rows

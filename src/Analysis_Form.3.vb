@@ -104,12 +104,12 @@ Partial Public Class Analysis_Form
         rowcount = 0
         n = 0
         j = 0
-        rowcount = IPA_DefsDataGridView.Rows.GetRowCount(DataGridViewElementStates.None)
+        rowcount = IPA_DefsDataGridView.Rows.Count
 
 
         n = 0
         m = 0
-        ' Starts from 1 To rowcount - 1 because GetRowCount with None includes the grid's new-row
+        ' Starts from 1 To rowcount - 1 because Rows.Count includes the grid's new-row
         ' placeholder. Every counting loop below relies on the same bound.
         For k = 1 To rowcount - 1
 

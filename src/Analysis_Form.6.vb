@@ -10,7 +10,7 @@ Partial Public Class Analysis_Form
         '/////////////////////////////////////////////////////////////////
         'Counting and drawing the repeated syllables in multi-syllabic words in the main file
         '/////////////////////////////////////////////////////////////////
-        Dim DataGridView1RowCount As Integer = Form1.DataGridView1.Rows.GetRowCount(DataGridViewElementStates.None)
+        Dim DataGridView1RowCount As Integer = Form1.DataGridView1.Rows.Count
         Dim ConsonantHarmonyBinder As Integer
 
         '///////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////
@@ -186,9 +186,11 @@ Partial Public Class Analysis_Form
             ' Cells(13) must already hold this row's reduplication count from the first pass, so
             ' reduplicated pairs are not counted again as harmony. Example: with b marked C and a
             ' marked V in the table, "ba.ba" has one reduplication, one consonant match and one
-            ' vowel match, so Cells(11) and Cells(12) both get 1 - 1 = 0.
-            Form1.DataGridView1.Rows(RowNo17).Cells(11).Value = ConsonantHarmonyCounter_CV_Inclusive - Form1.DataGridView1.Rows(RowNo17).Cells(13).Value
-            Form1.DataGridView1.Rows(RowNo17).Cells(12).Value = ConsonantHarmonyCounter_V_Inclusive - Form1.DataGridView1.Rows(RowNo17).Cells(13).Value
+            ' vowel match, so Cells(11) and Cells(12) both get 1 - 1 = 0. Reduplications count
+            ' pairs of syllables and matches count positions, so "ba.ba.ba.ba" (6 pairs, 3 matches)
+            ' would go below 0; it gets 0.
+            Form1.DataGridView1.Rows(RowNo17).Cells(11).Value = Math.Max(0, ConsonantHarmonyCounter_CV_Inclusive - CInt(Form1.DataGridView1.Rows(RowNo17).Cells(13).Value))
+            Form1.DataGridView1.Rows(RowNo17).Cells(12).Value = Math.Max(0, ConsonantHarmonyCounter_V_Inclusive - CInt(Form1.DataGridView1.Rows(RowNo17).Cells(13).Value))
             RowNo17 = RowNo17 + 1
         Next Ry
         '//////////////////////////////////////////////////////////////
@@ -197,9 +199,13 @@ Partial Public Class Analysis_Form
         StatisticsDataGridView.Rows(12).Cells(1).Value = NumberOfHarmonizedVowels_Inclusive
         StatisticsDataGridView.Rows(13).Cells(1).Value = NumberOfPreboundaryConsonants_Harmonized_Consonants
         StatisticsDataGridView.Rows(14).Cells(1).Value = ConsonantHarmonyBinder
-        ' The frequencies are recomputed only when their divisor is above zero; otherwise they
-        ' keep their earlier values. Example: 3 reduplications over 4 words gives 0.75, which
-        ' FormatPercent shows as a percentage.
+        ' The frequencies are computed only when their divisor is above zero; otherwise they are
+        ' 0. Example: 3 reduplications over 4 words gives 0.75, which FormatPercent shows as a
+        ' percentage.
+        FreqReduplicatedSyl = 0
+        FreqHarmonizedConsMultiSyl = 0
+        FreqHarmonizedVowel = 0
+        FreqHarmonizedConsMonoSyl = 0
         If MultiSyllabicWords > 0 Then
             FreqReduplicatedSyl = ReduplicationCounter_Total / MultiSyllabicWords
             FreqHarmonizedConsMultiSyl = NumberOfPreboundaryConsonants_Harmonized_Consonants / MultiSyllabicWords
@@ -433,7 +439,7 @@ Partial Public Class Analysis_Form
         Dim CurrentCharacter_1 As String
         Dim Phonemes As String
         Dim CharCounter As Integer
-        NumberOfRows_DefsTable = IPA_DefsDataGridView.Rows.GetRowCount(DataGridViewElementStates.None)
+        NumberOfRows_DefsTable = IPA_DefsDataGridView.Rows.Count
         Length_TargetWord = Len(TargetWord_GetCV_Value_2)
         CharCounter = 1
         CurrentCharacter_1 = Mid(TargetWord_GetCV_Value_2, StartCharPos, 1)
@@ -493,9 +499,11 @@ Partial Public Class Analysis_Form
         '////////////////////////////////////////////////////////////
         Dim P As Char
         Syllable_SyllableShape = ""
+        StartCharPos = 1
         For Each P In TargetWord_GetCV_Value_2
             GetCV_Value_2()
             Syllable_SyllableShape = Syllable_SyllableShape + CV_Value5
+            StartCharPos += 1
         Next P
     End Sub
     ''' <summary>
@@ -506,7 +514,7 @@ Partial Public Class Analysis_Form
         Dim Row As Integer
         Dim CurrentCharacter As String
         Dim Partial_Segment As String
-        SM_RowCount = StatisticsDataGridView.Rows.GetRowCount(DataGridViewElementStates.None)
+        SM_RowCount = StatisticsDataGridView.Rows.Count
         Row = 0
         For I = 1 To SM_RowCount - 1
             CurrentCharacter = StatisticsDataGridView.Rows(Row).Cells(2).Value
@@ -565,7 +573,7 @@ Partial Public Class Analysis_Form
         Dim TargetUtteranceBoundaryCount_c3 As Integer
         Dim UtteranceBoundaryCount_c3 As Integer
 
-        DataGridView1RowCount = Form1.DataGridView1.Rows.GetRowCount(DataGridViewElementStates.None) - 1
+        DataGridView1RowCount = Form1.DataGridView1.Rows.Count - 1
         RowNo4 = 0
         DeletionAndEpenthesis = 0
         UtteranceBoundaryCount_c3 = 0
@@ -623,7 +631,7 @@ Partial Public Class Analysis_Form
         Dim RowNo As Integer = 0
         Dim RowNo12 As Integer = 0
         Dim ColNo As Integer = 0
-        DataGridView1RowCount = Form1.DataGridView1.Rows.GetRowCount(DataGridViewElementStates.None) - 1
+        DataGridView1RowCount = Form1.DataGridView1.Rows.Count - 1
         Sender = "SyllableExtractor1"
         For QQ = 1 To 2
             ' RowNo12 restarts at 0 on each pass, so the second-pass syllable of each word lands

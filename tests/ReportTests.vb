@@ -165,4 +165,12 @@ Public Class ReportTests
         Click(Report.Button21, Report.DataGridView1)
         CollectionAssert.AreEqual(New String() {"Utterance|HarmC|HarmV|Redup", "ba.ba|0|0|1", "gɔg|1|0|0"}, ListLines())
     End Sub
+
+    <Test>
+    Public Sub PrintOpensThePrintingOptions()
+        Report.Button23.PerformClick()
+        Dim options As PAL.Form8 = PAL.My.MyProject.Forms.Form8
+        Assert.IsTrue(options.Visible)
+        options.Close()
+    End Sub
 End Class

@@ -229,6 +229,10 @@ Public Class Form8
         ' Picks the panel for this page from PanelNumber. Each call prints one whole panel as one
         ' page.
         GetCurrentPanel()
+        ' Under Mono text is placed in points whatever the page unit, while shapes and images
+        ' follow it. Points scaled to hundredths of an inch put all three where the panel has them.
+        e.Graphics.PageUnit = GraphicsUnit.Point
+        e.Graphics.Transform = New Drawing2D.Matrix(0.72!, 0, 0, 0.72!, 0, 0)
         Dim currentpage As Integer = page - 1
         Dim NewPage As Boolean
         Dim verticalOffset As Integer = currentpage * PrintDocument1.DefaultPageSettings.Bounds.Height
@@ -691,10 +695,10 @@ Public Class Form8
         Dim i6 As Integer
         Dim i7 As Integer
 
-        ' DataGridViewElementStates.None applies no state filter, so hidden rows and columns are
-        ' counted and copied too.
-        DataGridRowCount = Form3.DataGridView1.Rows.GetRowCount(DataGridViewElementStates.None)
-        DataGridColumnCount = Form3.DataGridView1.Columns.GetColumnCount(DataGridViewElementStates.None)
+        ' Every row and column, hidden ones too, is counted and copied (under Mono
+        ' GetRowCount(DataGridViewElementStates.None) and GetColumnCount count none).
+        DataGridRowCount = Form3.DataGridView1.Rows.Count
+        DataGridColumnCount = Form3.DataGridView1.Columns.Count
 
         Form10.DataGridView1.RowCount = DataGridRowCount
         ' The extra column sits at index 0, so source column n lands in target column n + 1.

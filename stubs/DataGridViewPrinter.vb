@@ -65,7 +65,7 @@ Public Class DataGridViewPrinter
                     If Printable(row) Then width = Math.Max(width, g.MeasureString(CellText(row, column), CellFont()).Width)
                 Next
                 Columns.Add(column)
-                Widths.Add(width + 2 * CellPadding)
+                Widths.Add(width + 2 * CellPadding + 1)
             End If
         Next
         Dim total As Single = 0
@@ -100,11 +100,18 @@ Public Class DataGridViewPrinter
     End Sub
 
     Public Function DrawDataGridView(ByVal g As Graphics) As Boolean
+        ' Drawn in points (Mono's printer places text in points whatever the page unit); the page
+        ' settings are in hundredths of an inch.
+        g.PageUnit = GraphicsUnit.Point
+        ' The page size comes from the paper (Mono's PageSettings.Bounds gives the margin bounds).
         Dim settings As PageSettings = Document.DefaultPageSettings
-        Dim left As Single = settings.Margins.Left
-        Dim top As Single = settings.Margins.Top
-        Dim pageWidth As Single = settings.Bounds.Width - settings.Margins.Left - settings.Margins.Right
-        Dim bottom As Single = settings.Bounds.Height - settings.Margins.Bottom
+        Dim paper As New SizeF(settings.PaperSize.Width, settings.PaperSize.Height)
+        If settings.Landscape Then paper = New SizeF(paper.Height, paper.Width)
+        Dim margins As New RectangleF(settings.Margins.Left * 0.72!, settings.Margins.Top * 0.72!, (paper.Width - settings.Margins.Left - settings.Margins.Right) * 0.72!, (paper.Height - settings.Margins.Top - settings.Margins.Bottom) * 0.72!)
+        Dim left As Single = margins.Left
+        Dim top As Single = margins.Top
+        Dim pageWidth As Single = margins.Width
+        Dim bottom As Single = margins.Bottom
         If Columns Is Nothing Then MeasureColumns(g, pageWidth)
         PageNumber += 1
 
@@ -117,7 +124,7 @@ Public Class DataGridViewPrinter
         If WithTitle Then
             Dim titleSize As SizeF = g.MeasureString(TitleText, TitleFont)
             Dim titleLeft As Single = left
-            If CenterOnPage Then titleLeft = settings.Margins.Left + (pageWidth - titleSize.Width) / 2
+            If CenterOnPage Then titleLeft = margins.Left + (pageWidth - titleSize.Width) / 2
             Using brush As New SolidBrush(TitleColor)
                 g.DrawString(TitleText, TitleFont, brush, titleLeft, top)
             End Using
@@ -153,7 +160,7 @@ Public Class DataGridViewPrinter
         If WithPaging Then
             Dim pageText As String = "Page " & PageNumber
             Dim pageSize As SizeF = g.MeasureString(pageText, CellFont())
-            g.DrawString(pageText, CellFont(), Brushes.Black, settings.Margins.Left + (pageWidth - pageSize.Width) / 2, bottom + 5)
+            g.DrawString(pageText, CellFont(), Brushes.Black, margins.Left + (pageWidth - pageSize.Width) / 2, bottom + 5)
         End If
 
         ' True while printable rows remain; at the end the printer is ready to print the grid again.

@@ -254,8 +254,9 @@ Public Class Form8
                     ' Stores on each control the page it would end on. With a page bounds height
                     ' of 1100, a control at Top 1000, Height 150 gets Int(1150 / 1100) + 1 = 2.
                     ' Only controls tagged 1 are drawn, because page is always 1. This overwrites
-                    ' Tag on Form3's and Form10's controls.
-                    SingleControl.Tag = Int((SingleControl.Top + SingleControl.Height) / PrintDocument1.DefaultPageSettings.Bounds.Height) + 1
+                    ' Tag on Form3's and Form10's controls. The page height is e.PageBounds' (under
+                    ' Mono DefaultPageSettings.Bounds is the margin bounds).
+                    SingleControl.Tag = Int((SingleControl.Top + SingleControl.Height) / e.PageBounds.Height) + 1
                     If SingleControl.Tag > maxPages Then maxPages = SingleControl.Tag
                 End If
             Next

@@ -48,9 +48,14 @@ Public Class DataGridViewPrinter
         Return value.ToString()
     End Function
 
-    ' The rows that print: visible rows, without the empty new-row line.
+    ' The rows that print: visible rows with something in them (not the empty new-row line, nor
+    ' its blank copy).
     Private Function Printable(ByVal row As DataGridViewRow) As Boolean
-        Return row.Visible AndAlso Not row.IsNewRow
+        If Not row.Visible OrElse row.IsNewRow Then Return False
+        For Each column As DataGridViewColumn In Grid.Columns
+            If CellText(row, column) <> "" Then Return True
+        Next
+        Return False
     End Function
 
     ' Each visible column is as wide as its widest text; all are scaled down together when the

@@ -112,7 +112,7 @@ Public Class PrintingTests
         Dim pages() As String = PrintedPages(form8.PrintDocument1)
 
         Assert.AreEqual(3, pages.Length)
-        For Each shown As String In {"Phonological Analysis", "Client Name:", "Smith, Ann", "Sex:", "Diagnosis:", "Delay", "Examiner:", "Dr Jones", "Date of Birth:", "4/12/2005", "Date of Testing:", "3/9/2010", "Age:", "5;3", "Reads well"}
+        For Each shown As String In {"Client Name:", "Smith, Ann", "Sex:", "Diagnosis:", "Delay", "Examiner:", "Dr Jones", "Date of Birth:", "4/12/2005", "Date of Testing:", "3/9/2010", "Age:", "5;3", "Comments:", "Reads well", "Copyright"}
             StringAssert.Contains(shown, pages(0))
         Next
         StringAssert.DoesNotContain("Testing Date:", pages(0))

@@ -31,40 +31,24 @@ Public Class PrintingTests
         Throw New TimeoutException("No PDF came out in " & PdfFolder)
     End Function
 
-    ''' <summary>What EnterClientInformation replaced, put back after each test.</summary>
-    Dim SavedClient() As Object
-    Dim SavedFlags() As Boolean
-
-    ''' <summary>The client information as Form5 saves it (rows 0 to 13 of the client grid).</summary>
-    Sub EnterClientInformation()
+    ''' <summary>The client information, entered in Form5 from Form1's menu and saved.</summary>
+    Shared Sub EnterClientInformation()
         Dim values() As String = {"Smith", "Ann", "F", "4", "12", "2005", "3", "9", "2010", "5", "3", "Delay", "Reads well", "Dr Jones"}
-        Dim form1 As PAL.Form1 = PAL.My.MyProject.Forms.Form1
-        PAL.My.MyProject.Forms.Analysis_Form.Show()
-        PAL.My.MyProject.Forms.Analysis_Form.Hide()
-        SavedClient = New Object(13) {}
+        PAL.My.MyProject.Forms.Form1.Show()
+        PAL.My.MyProject.Forms.Form1.ClientInformationToolStripMenuItem.PerformClick()
+        Dim form5 As PAL.Form5 = PAL.My.MyProject.Forms.Form5
+        Dim boxes() As TextBox = {form5.LastNameTextbox, form5.FirstNameTextBox, form5.SexTextBox, form5.DOBMTextBox, form5.DOBDTextBox, form5.DOBYTextBox, form5.DOTMTextBox, form5.DOTDTextBox, form5.DOTYTextBox, form5.AgeYTextBox, form5.AgeMTextBox, form5.DiagTextBox, form5.CommentsTextBox, form5.ExaminerTextBox}
         For i As Integer = 0 To 13
-            SavedClient(i) = PAL.My.MyProject.Forms.Analysis_Form.Client_InfoDataGridView.Rows(i).Cells(1).Value
-            PAL.My.MyProject.Forms.Analysis_Form.Client_InfoDataGridView.Rows(i).Cells(1).Value = values(i)
+            boxes(i).Text = values(i)
         Next
-        SavedFlags = {form1.DOBLabelOK, form1.DOTLabelOK, form1.AgeLabelOK}
-        form1.DOBLabelOK = True
-        form1.DOTLabelOK = True
-        form1.AgeLabelOK = True
+        form5.Button1.PerformClick()
     End Sub
 
     <TearDown>
     Public Sub PutBack()
         PAL.My.MyProject.Forms.Form10 = Nothing
         PAL.My.MyProject.Forms.Form8 = Nothing
-        If SavedClient IsNot Nothing Then
-            For i As Integer = 0 To 13
-                PAL.My.MyProject.Forms.Analysis_Form.Client_InfoDataGridView.Rows(i).Cells(1).Value = SavedClient(i)
-            Next
-            PAL.My.MyProject.Forms.Form1.DOBLabelOK = SavedFlags(0)
-            PAL.My.MyProject.Forms.Form1.DOTLabelOK = SavedFlags(1)
-            PAL.My.MyProject.Forms.Form1.AgeLabelOK = SavedFlags(2)
-            SavedClient = Nothing
-        End If
+        PAL.My.MyProject.Forms.Form1.NewSample()
     End Sub
 
     ''' <summary>
@@ -131,52 +115,45 @@ Public Class PrintingTests
     ''' </summary>
     <Test>
     Public Sub SpeechSampleAndWordListsPrintOverTheirPages()
-        Dim sample As DataTable = CType(PAL.My.MyProject.Forms.Form1.IPAdefsDataSet, DataSet).Tables("Speech_Sample")
-        Dim kept As DataTable = sample.Copy()
-        sample.Clear()
-        Try
-            For i As Integer = 1 To 60
-                Dim word As DataRow = sample.NewRow()
-                word(0) = If(i Mod 2 = 0, "ba.bi", "dog")
-                word(1) = word(0)
-                word(2) = If(i Mod 2 = 0, "CV.CV", "CVC")
-                word(3) = If(i Mod 2 = 0, 2, 1)
-                For column As Integer = 4 To 13
-                    word(column) = 0
-                Next
-                If i Mod 3 = 0 Then word(4) = 1
-                If i Mod 4 = 0 Then word(11) = 1
-                word(14) = "w" & i
-                sample.Rows.Add(word)
+        PAL.My.MyProject.Forms.Form1.Show()
+        Dim sample As DataTable = PAL.My.MyProject.Forms.Form1.IPAdefsDataSet.Tables("Speech_Sample")
+        For i As Integer = 1 To 60
+            Dim word As DataRow = sample.NewRow()
+            word(0) = If(i Mod 2 = 0, "ba.bi", "dog")
+            word(1) = word(0)
+            word(2) = If(i Mod 2 = 0, "CV.CV", "CVC")
+            word(3) = If(i Mod 2 = 0, 2, 1)
+            For column As Integer = 4 To 13
+                word(column) = 0
             Next
-            PAL.My.MyProject.Forms.Form1.Show()
-            Dim form8 As PAL.Form8 = PAL.My.MyProject.Forms.Form8
-            Dim form3 As PAL.Form3 = PAL.My.MyProject.Forms.Form3
-            Dim printer As FieldInfo = GetType(PAL.Form8).GetField("MyDataGridViewPrinter", BindingFlags.Instance Or BindingFlags.NonPublic)
-            ' Routine, document, title, words, pages.
-            Dim lists() As Object = {
-                New Object() {New Action(AddressOf form3.CompleteWordList), form8.PrintDocument2, "Speech Sample", 60, 3},
-                New Object() {New Action(AddressOf form3.WordListClusters), form8.PrintDocument3, "Words with Clusters", 20, 1},
-                New Object() {New Action(AddressOf form3.WordListSyllableShapes), form8.PrintDocument4, "Syllable Shapes", 60, 3},
-                New Object() {New Action(AddressOf form3.WordListMono), form8.PrintDocument5, "Monosyllabic Words", 30, 2},
-                New Object() {New Action(AddressOf form3.WordListMulti), form8.PrintDocument6, "Multisyllabic Words", 30, 2},
-                New Object() {New Action(AddressOf form3.WordListHarmony), form8.PrintDocument7, "Words with Harmony & Reduplication", 15, 1}}
-            form8.SpeechSamplePrintCheckBoxes()
-            For Each list As Object() In lists
-                CType(list(0), Action).Invoke()
-                form8.GetDataFromDataGridview()
-                Assert.AreEqual(list(3), PAL.My.MyProject.Forms.Form10.DataGridView1.Rows.Count, list(2))
-                printer.SetValue(form8, New PAL.DataGridViewPrinter(PAL.My.MyProject.Forms.Form10.DataGridView1, list(1), False, True, list(2), New Font("Tahoma", 14, FontStyle.Bold, GraphicsUnit.Point), Color.Black, True))
-                Dim pages() As String = PrintedPages(list(1))
-                Assert.AreEqual(list(4), pages.Length, list(2))
-                For page As Integer = 1 To pages.Length
-                    StringAssert.Contains(list(2), pages(page - 1))
-                    StringAssert.Contains("Page " & page, pages(page - 1))
-                Next
+            If i Mod 3 = 0 Then word(4) = 1
+            If i Mod 4 = 0 Then word(11) = 1
+            word(14) = "w" & i
+            sample.Rows.Add(word)
+        Next
+        Dim form8 As PAL.Form8 = PAL.My.MyProject.Forms.Form8
+        Dim form3 As PAL.Form3 = PAL.My.MyProject.Forms.Form3
+        Dim printer As FieldInfo = GetType(PAL.Form8).GetField("MyDataGridViewPrinter", BindingFlags.Instance Or BindingFlags.NonPublic)
+        ' Routine, document, title, words, pages.
+        Dim lists() As Object = {
+            New Object() {New Action(AddressOf form3.CompleteWordList), form8.PrintDocument2, "Speech Sample", 60, 3},
+            New Object() {New Action(AddressOf form3.WordListClusters), form8.PrintDocument3, "Words with Clusters", 20, 1},
+            New Object() {New Action(AddressOf form3.WordListSyllableShapes), form8.PrintDocument4, "Syllable Shapes", 60, 3},
+            New Object() {New Action(AddressOf form3.WordListMono), form8.PrintDocument5, "Monosyllabic Words", 30, 2},
+            New Object() {New Action(AddressOf form3.WordListMulti), form8.PrintDocument6, "Multisyllabic Words", 30, 2},
+            New Object() {New Action(AddressOf form3.WordListHarmony), form8.PrintDocument7, "Words with Harmony & Reduplication", 15, 1}}
+        form8.SpeechSamplePrintCheckBoxes()
+        For Each list As Object() In lists
+            CType(list(0), Action).Invoke()
+            form8.GetDataFromDataGridview()
+            Assert.AreEqual(list(3), PAL.My.MyProject.Forms.Form10.DataGridView1.Rows.Count, list(2))
+            printer.SetValue(form8, New PAL.DataGridViewPrinter(PAL.My.MyProject.Forms.Form10.DataGridView1, list(1), False, True, list(2), New Font("Tahoma", 14, FontStyle.Bold, GraphicsUnit.Point), Color.Black, True))
+            Dim pages() As String = PrintedPages(list(1))
+            Assert.AreEqual(list(4), pages.Length, list(2))
+            For page As Integer = 1 To pages.Length
+                StringAssert.Contains(list(2), pages(page - 1))
+                StringAssert.Contains("Page " & page, pages(page - 1))
             Next
-        Finally
-            sample.Clear()
-            sample.Merge(kept)
-        End Try
+        Next
     End Sub
 End Class

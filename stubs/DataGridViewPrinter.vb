@@ -58,30 +58,40 @@ Public Class DataGridViewPrinter
         Return False
     End Function
 
-    ' Each visible column is as wide as its widest text; all are scaled down together when the
-    ' table is wider than the page.
+    ' Each visible column is as wide as its widest cell and the longest word of its header. When
+    ' the table is wider than the page, headers wrap first (each column keeps its widest cell and
+    ' shares what room is left); only when the cells alone are too wide do all columns shrink.
     Private Sub MeasureColumns(ByVal g As Graphics, ByVal pageWidth As Single)
         Columns = New List(Of DataGridViewColumn)
         Widths = New List(Of Single)
+        Dim cells As New List(Of Single)
+        Dim cellsTotal As Single = 0
+        Dim total As Single = 0
         For Each column As DataGridViewColumn In Grid.Columns
             If column.Visible Then
-                Dim width As Single = g.MeasureString(column.HeaderText, HeaderFont()).Width
+                Dim cell As Single = 0
                 For Each row As DataGridViewRow In Grid.Rows
-                    If Printable(row) Then width = Math.Max(width, g.MeasureString(CellText(row, column), CellFont()).Width)
+                    If Printable(row) Then cell = Math.Max(cell, g.MeasureString(CellText(row, column), CellFont()).Width)
+                Next
+                Dim width As Single = cell
+                For Each word As String In column.HeaderText.Split(" "c)
+                    width = Math.Max(width, g.MeasureString(word, HeaderFont()).Width)
                 Next
                 Columns.Add(column)
+                cells.Add(cell + 2 * CellPadding + 1)
                 Widths.Add(width + 2 * CellPadding + 1)
+                cellsTotal += cells(cells.Count - 1)
+                total += Widths(Widths.Count - 1)
             End If
         Next
-        Dim total As Single = 0
-        For Each width As Single In Widths
-            total += width
+        For i As Integer = 0 To Widths.Count - 1
+            If total <= pageWidth Then
+            ElseIf cellsTotal < pageWidth Then
+                Widths(i) = cells(i) + (Widths(i) - cells(i)) * (pageWidth - cellsTotal) / (total - cellsTotal)
+            Else
+                Widths(i) = cells(i) * pageWidth / cellsTotal
+            End If
         Next
-        If total > pageWidth Then
-            For i As Integer = 0 To Widths.Count - 1
-                Widths(i) = Widths(i) * pageWidth / total
-            Next
-        End If
     End Sub
 
     ' Height of one line of cells: the tallest text once wrapped to its column width.

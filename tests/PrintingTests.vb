@@ -146,10 +146,11 @@ Public Class PrintingTests
         For Each list As Object() In lists
             CType(list(0), Action).Invoke()
             form8.GetDataFromDataGridview()
-            Assert.AreEqual(list(3), PAL.My.MyProject.Forms.Form10.DataGridView1.Rows.Count, list(2))
             printer.SetValue(form8, New PAL.DataGridViewPrinter(PAL.My.MyProject.Forms.Form10.DataGridView1, list(1), False, True, list(2), New Font("Tahoma", 14, FontStyle.Bold, GraphicsUnit.Point), Color.Black, True))
             Dim pages() As String = PrintedPages(list(1))
             Assert.AreEqual(list(4), pages.Length, list(2))
+            ' Each word once, on a line of its own that starts with its row number.
+            Assert.AreEqual(list(3), Text.RegularExpressions.Regex.Matches(String.Join(vbLf, pages), "^ *\d+ ", Text.RegularExpressions.RegexOptions.Multiline).Count, list(2))
             For page As Integer = 1 To pages.Length
                 StringAssert.Contains(list(2), pages(page - 1))
                 StringAssert.Contains("Page " & page, pages(page - 1))

@@ -438,6 +438,8 @@ Public Class Form1
         Language_Selected = "English"
         SyllableBoundariesDefined = False
         For i = 0 To noRows - 1
+            ' The analysis reads an empty utterance (DBNull from the table, Nothing where never typed) as "".
+            If Convert.ToString(DataGridView1.Rows(i).Cells(0).Value) = "" And Not DataGridView1.Rows(i).IsNewRow Then DataGridView1.Rows(i).Cells(0).Value = ""
             If InStr(Convert.ToString(DataGridView1.Rows(i).Cells(0).Value) & Convert.ToString(DataGridView1.Rows(i).Cells(1).Value), ".") > 0 Then SyllableBoundariesDefined = True
         Next
         Analysis_Form.Show()

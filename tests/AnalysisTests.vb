@@ -120,4 +120,11 @@ Public Class AnalysisTests
         Analyse("tɑp", "stɑp", "ba.na", "ba.na")
         Assert.AreEqual({"0", "0.00%", "Absent"}, {Cell(stats, "Initial CC", 1), Cell(stats, "Initial CC", 2), Cell(stats, "Initial CC", 3)})
     End Sub
+
+    <Test>
+    Public Sub AWordWithoutItsUtteranceInTheTableIsLeftOut()
+        Analyse("mi", "mi", Nothing, "hæt", "ba.ti", "ba.ti")
+        Dim ipa As DataGridView = Analysis.IPA_DefsDataGridView
+        Assert.AreEqual({"1", "1", "0"}, {Cell(ipa, "m", 3), Cell(ipa, "b", 3), Cell(ipa, "h", 3)})
+    End Sub
 End Class

@@ -249,4 +249,33 @@ Public Class Form1Tests
         Assert.AreEqual(2, f.noRows)
         Assert.IsTrue(f.SyllableBoundariesDefined)
     End Sub
+
+    <Test>
+    Public Sub AWordWithoutItsUtteranceIsLeftOutWhenTheErrorIsIgnored()
+        Dim f As PAL.Form1 = Main()
+        TypeInto(0, 0, "mi")
+        TypeInto(0, 1, "mi")
+        TypeInto(1, 1, "hæt")
+        TypeInto(2, 0, "bɛst")
+        TypeInto(2, 1, "bɛst")
+        f.AnalyzeToolStripMenuItem.PerformClick()
+        Dim checker As PAL.ErrorChecker = PAL.My.MyProject.Forms.ErrorChecker
+        StringAssert.Contains("row number 2.  The utterance was not defined", checker.ErrorLabel.Text)
+        ' No word has a ".", so the analysis says the boundaries were not defined (closed here).
+        Dim closer As New Timer With {.Interval = 200}
+        AddHandler closer.Tick, Sub() Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(open) open.GetType().Name = "MessageBoxForm")?.Close()
+        closer.Start()
+        checker.Button2.PerformClick()
+        closer.Stop()
+        Dim analysis As PAL.Analysis_Form = PAL.My.MyProject.Forms.Analysis_Form
+        Dim counts As New List(Of String)
+        For Each row As DataGridViewRow In analysis.IPA_DefsDataGridView.Rows
+            If {"m", "b", "h"}.Contains(Convert.ToString(row.Cells(0).Value)) Then counts.Add(row.Cells(0).Value & " " & row.Cells(3).Value)
+        Next
+        For Each row As DataGridViewRow In analysis.ClustersDataGridView.Rows
+            If Convert.ToString(row.Cells(0).Value) = "st" Then counts.Add("st " & row.Cells(3).Value & " " & row.Cells(4).Value)
+        Next
+        Assert.AreEqual({"b 1", "h 0", "m 1", "st 0 1"}, counts.OrderBy(Function(c) c).ToArray())
+        Assert.IsTrue(PAL.My.MyProject.Forms.Form3.Visible, "IPA_Values ends in the report")
+    End Sub
 End Class

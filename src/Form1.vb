@@ -119,7 +119,8 @@ Public Class Form1
     Private Sub DataGridView1_RowsRemoved(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowsRemovedEventArgs) Handles DataGridView1.RowsRemoved
         NumberRows(e.RowIndex)
         If Copying Then Return
-        HasFileBeenSaved = False
+        ' Under Mono the grid's build removes rows before any word is in the table; that changes nothing.
+        If e.RowIndex < IPAdefsDataSet.Speech_Sample.Rows.Count Then HasFileBeenSaved = False
         Copying = True
         For i = 1 To e.RowCount
             If e.RowIndex < IPAdefsDataSet.Speech_Sample.Rows.Count Then IPAdefsDataSet.Speech_Sample.Rows.RemoveAt(e.RowIndex)

@@ -4,7 +4,9 @@
 <TestFixture>
 Public Class StartTests
     <Test>
-    Public Sub MainFormIsForm1WithTheSpeechSampleGrid()
+    Public Sub MainFormIsForm1WithTheSpeechSampleGridAndNothingUnsaved()
+        ' The program starts with no Form1 yet.
+        PAL.My.MyProject.Forms.Form1 = Nothing
         Dim main As Form = Program.MainForm()
         main.Show()
         Assert.AreSame(PAL.My.MyProject.Forms.Form1, main)
@@ -12,5 +14,6 @@ Public Class StartTests
         Assert.AreEqual(17, grid.Columns.Count)
         Assert.AreEqual("Utterance", grid.Columns(0).HeaderText)
         Assert.AreEqual("Target", grid.Columns(1).HeaderText)
+        Assert.IsTrue(CType(main, PAL.Form1).HasFileBeenSaved)
     End Sub
 End Class

@@ -188,8 +188,9 @@ Partial Public Class Analysis_Form
                 SubsubString = Form1.DataGridView1.Rows(n).Cells(0).Value
 
                 ' One-character utterances are skipped, so a single sound is counted as initial
-                ' but never as final.
-                If Len(SubsubString) > 1 Then
+                ' but never as final. Mid throws when its start is below 1, so utterances shorter
+                ' than the symbol are skipped too.
+                If Len(SubsubString) > 1 And Len(SubsubString) - (lengthloc - 1) > 0 Then
 
                     ' Takes the last lengthloc characters of the utterance. For "kat" and a
                     ' one-character symbol, Mid("kat", 3, 1) gives "t"; for a two-character symbol

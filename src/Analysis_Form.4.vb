@@ -146,8 +146,8 @@ Partial Public Class Analysis_Form
 
         CountPointer = 0
 
-        ' This is the same prefix subtraction for the word-final counts in column 4. The
-        ' comparison still uses the leading characters of each later entry.
+        ' This is the same subtraction for the word-final counts in column 4, matched by the
+        ' trailing characters of each later entry: ks loses the final count of lks.
         For r = 1 To q - 1
 
 
@@ -159,7 +159,7 @@ Partial Public Class Analysis_Form
             ClusteroCurrentLen = Len(ClustersDataGridView.Rows(CountPointer).Cells(0).Value)
 
             For z = 1 To q - CountPointer - 1
-                NextEntry = Mid(ClustersDataGridView.Rows(secondpointer).Cells(0).Value, 1, ClusteroCurrentLen)
+                NextEntry = Strings.Right(ClustersDataGridView.Rows(secondpointer).Cells(0).Value, ClusteroCurrentLen)
                 If NextEntry = MatchedEntry Then
                     If ClustersDataGridView.Rows(secondpointer).Cells(4).Value > 0 Then
                         CountMatch = CountMatch + 1
@@ -396,7 +396,7 @@ Nextrecord:
         For q = 1 To NInitialClustersRows
             NextEntry = CStr(SelectedLanguage_Phonemes.Rows(Counter).Cells(0).Value)
             If TypeName(SelectedLanguage_Phonemes.Rows(Counter).Cells(1).Value) = "DBNull" Then
-
+                PreferredPosition = ""
             Else
                 PreferredPosition = CStr(SelectedLanguage_Phonemes.Rows(Counter).Cells(1).Value)
 

@@ -189,9 +189,10 @@ Partial Public Class Analysis_Form
                     ' window cannot run past the word.
                     Val3 = Mid(SearchItem, v, 4)
                     If Val3 = "VCCV" Then Form1.DataGridView1.Rows(RowNo15).Cells(6).Value = 1
-                    ' The v > 1 check keeps a word-initial "CCCV" out of the medial count.
+                    ' The v > 1 check keeps a word-initial "CCCV" out of the medial count, and the
+                    ' v + 3 < CountMe check a word-final "VCCC".
                     If Val3 = "CCCV" AndAlso v > 1 Then Form1.DataGridView1.Rows(RowNo15).Cells(7).Value = 1
-                    If Val3 = "VCCC" AndAlso v < CountMe Then Form1.DataGridView1.Rows(RowNo15).Cells(7).Value = 1
+                    If Val3 = "VCCC" AndAlso v + 3 < CountMe Then Form1.DataGridView1.Rows(RowNo15).Cells(7).Value = 1
                     v += 1
                 Next
             End If

@@ -555,7 +555,7 @@ Partial Public Class Analysis_Form
         S_Dot = 0
         Dim TargetWord_SyllableNoBoundary As String
         Dim EachCharacter As Char
-        TargetWord_SyllableNoBoundary = Form1.DataGridView1.Rows(RowNo17).Cells(0).Value
+        TargetWord_SyllableNoBoundary = Convert.ToString(Form1.DataGridView1.Rows(RowNo17).Cells(0).Value)
         For Each EachCharacter In TargetWord_SyllableNoBoundary
             If EachCharacter = "." Then
                 S_Dot = S_Dot + 1

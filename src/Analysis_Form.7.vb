@@ -13,16 +13,18 @@ Partial Public Class Analysis_Form
         Dim Cluster_CelUtterance As String = CurrentDatagridview.Rows(RowNumber_CompareTargetandUtterance).Cells(6).Value     'cluster for utterance
         Dim PositionofVowelTargetSyllable, PositionofVowelUtteranceSyllable As Integer
         ' VowelPosition writes PositionofVowel only when it meets a V or a lone C, so the value is
-        ' cleared first.
+        ' cleared before each call: a syllable with no vowel gets 0.
         PositionofVowel = 0
         TargetWord_GetCV_Value_2 = TargetSyllable_ClusterFilter
         VowelPosition()                                                                    'find position of vowel or first vowel in target syllable
         PositionofVowelTargetSyllable = PositionofVowel
+        PositionofVowel = 0
         TargetWord_GetCV_Value_2 = UtteranceSyllable_ClusterFilter
         VowelPosition()                                                                    'find position of vowel or first vowel in utterance syllable
         PositionofVowelUtteranceSyllable = PositionofVowel
         ' Characters before the vowel position form the onset and characters after it the coda. A
-        ' vowel at 1 means the target has no onset.
+        ' vowel at 1 means the target has no onset. A syllable left at 0 (no vowel) is not
+        ' compared.
         If PositionofVowelTargetSyllable = 1 Then
             If PositionofVowelUtteranceSyllable > 1 Then
                 ' The target has no onset, so the whole utterance onset is extra: utterance "ska"
@@ -45,7 +47,7 @@ Partial Public Class Analysis_Form
                 End If
                 Rownumber_RuleList += 1
             End If                                                                                                             'otherwise do nothing
-        ElseIf PositionofVowelTargetSyllable > 1 Then
+        ElseIf PositionofVowelTargetSyllable > 1 And PositionofVowelUtteranceSyllable > 0 Then
             ' The onsets are the same length, so only the codas can differ, and only when the
             ' syllable lengths differ.
             If PositionofVowelUtteranceSyllable = PositionofVowelTargetSyllable Then

@@ -27,8 +27,7 @@ Public Class Form10
         Column2First.Text = Number1Column2
         Column2Second.Text = Number2Column2
         Column2Third.Text = Number3Column2
-        CoverSheetPanel.AutoScrollPosition.X.Equals(5)
-        CoverSheetPanel.AutoScrollPosition.Y.Equals(5)
+        CoverSheetPanel.AutoScrollPosition = New Point(5, 5)
 
 
     End Sub

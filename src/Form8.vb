@@ -216,6 +216,7 @@ Public Class Form8
                 ShowForm3Buttons()
             Else
                 MsgBox("You have not selected any reports to print.  Please choose a report, then continue.", vbInformation)
+                Exit Sub
             End If
             ' Closed only after every Print() has returned, since the grid and cover sheet it
             ' holds are read while pages are drawn.
@@ -282,11 +283,13 @@ Public Class Form8
                     ' labels room.
                     currentstringformat.FormatFlags = StringFormatFlags.NoClip
 
+                    Dim TextBrush As New SolidBrush(SingleControl.ForeColor)
                     e.Graphics.DrawString(SingleControl.Text, _
                         SingleControl.Font, _
-                        New SolidBrush(SingleControl.ForeColor), _
+                        TextBrush, _
                         New RectangleF(SingleControl.Left, SingleControl.Top - verticalOffset + Height, SingleControl.Width + 50, SingleControl.Height), _
                         currentstringformat)
+                    TextBrush.Dispose()
 
                 End If
 
@@ -295,18 +298,20 @@ Public Class Form8
                     Dim currentstringformat As New StringFormat
                     If TypeOf SingleControl Is System.Windows.Forms.TextBox Then
                         If CType(SingleControl, System.Windows.Forms.TextBox).TextAlign = HorizontalAlignment.Right Then
-                            currentstringformat.Alignment = StringAlignment.Near
-                        ElseIf CType(SingleControl, System.Windows.Forms.TextBox).TextAlign = HorizontalAlignment.Center Then
                             currentstringformat.Alignment = StringAlignment.Far
+                        ElseIf CType(SingleControl, System.Windows.Forms.TextBox).TextAlign = HorizontalAlignment.Center Then
+                            currentstringformat.Alignment = StringAlignment.Center
                         End If
                     End If
                     currentstringformat.FormatFlags = StringFormatFlags.NoClip
 
+                    Dim TextBrush As New SolidBrush(SingleControl.ForeColor)
                     e.Graphics.DrawString(SingleControl.Text, _
                         SingleControl.Font, _
-                        New SolidBrush(SingleControl.ForeColor), _
+                        TextBrush, _
                         New RectangleF(SingleControl.Left, SingleControl.Top - verticalOffset + Height, SingleControl.Width + 50, SingleControl.Height), _
                         currentstringformat)
+                    TextBrush.Dispose()
 
                 End If
 
@@ -324,6 +329,7 @@ Public Class Form8
                     ' image is then placed at its Location, shifted down by the top margin.
                     SingleControl.DrawToBitmap(bm, New System.Drawing.Rectangle(0, 0, bm.Width, bm.Height))
                     e.Graphics.DrawImage(bm, b, y + Height)
+                    bm.Dispose()
 
                 End If
 
@@ -342,6 +348,7 @@ Public Class Form8
                         SingleControl.DrawToBitmap(bm, New System.Drawing.Rectangle(0, 0, bm.Width, bm.Height))
                         e.Graphics.DrawImage(bm, b, y + Height)
                     End If
+                    bm.Dispose()
 
                 End If
             End If
@@ -351,9 +358,11 @@ Public Class Form8
         ' 30, 295 and 500.
         If CurrentPanel.Name = "CoverSheetPanel" Then
         Else
-            e.Graphics.DrawString(ClientNameLabelPrint, New Font("Arial", 10, FontStyle.Regular), Brushes.Black, 30, 25)
-            e.Graphics.DrawString(DOTLabelPrint, New Font("Arial", 10, FontStyle.Regular), Brushes.Black, 295, 25)
-            e.Graphics.DrawString(ExaminerLabelPrint, New Font("Arial", 10, FontStyle.Regular), Brushes.Black, 500, 25)
+            Dim HeaderFont As New Font("Arial", 10, FontStyle.Regular)
+            e.Graphics.DrawString(ClientNameLabelPrint, HeaderFont, Brushes.Black, 30, 25)
+            e.Graphics.DrawString(DOTLabelPrint, HeaderFont, Brushes.Black, 295, 25)
+            e.Graphics.DrawString(ExaminerLabelPrint, HeaderFont, Brushes.Black, 500, 25)
+            HeaderFont.Dispose()
         End If
 
         NewPage = False

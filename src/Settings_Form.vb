@@ -111,6 +111,7 @@ Public Class Settings_Form
 
         ' These checkbox defaults reach the grid at once through their CheckedChanged handlers.
         ' The folder paths set below reach it only when OK or Apply is pressed.
+        Me.ErrorChecking_CheckBox.Checked = True
         Me.AutoUpdate_CheckBox.Checked = True
         Me.ShowCodes_CheckBox.Checked = True
         Me.IPAAssistant_CheckBox.Checked = True

@@ -55,6 +55,21 @@ Public Class AnalysisTests
         Assert.AreEqual("0", Cell(ipa, "s", 3))
         Assert.AreEqual("1", Cell(ipa, "p", 5))
         Assert.AreEqual({"1", "0"}, {Cell(Analysis.ClustersDataGridView, "st", 3), Cell(Analysis.ClustersDataGridView, "st", 4)})
+        ' A final cluster is not counted again under its ending (ks) nor taken from its beginning (ŋk).
+        ' A symbol longer than an utterance is not looked for at its end.
+        Dim defs As DataTable = Analysis.IPAdefsDataSet.Tables("IPA Defs")
+        Dim longer As DataRow = defs.NewRow()
+        longer.ItemArray = defs.Rows(0).ItemArray
+        longer("IPA") = "t͡ʃ"
+        longer("ID") = 999
+        defs.Rows.Add(longer)
+        Try
+            Analyse("θɪŋks", "θɪŋks", "ba", "ba", "ba.na", "ba.na")
+            Assert.AreEqual({"0", "0", "1"}, {Cell(Analysis.ClustersDataGridView, "ks", 4), Cell(Analysis.ClustersDataGridView, "ŋk", 4), Cell(Analysis.ClustersDataGridView, "ŋks", 4)})
+            Assert.AreEqual("0", Cell(ipa, "t͡ʃ", 5))
+        Finally
+            longer.Delete()
+        End Try
     End Sub
 
     <Test>
@@ -79,6 +94,16 @@ Public Class AnalysisTests
         Assert.AreEqual({"12", "1", "1"}, {Cell(stats, "Total Syllables", 1), Cell(stats, "Other Syllable Shapes", 1), Cell(stats, "CVC", 1)})
         Assert.AreEqual({"3", "60.00%", "Frequent"}, {Cell(stats, "Two-Syllable Words", 1), Cell(stats, "Two-Syllable Words", 2), Cell(stats, "Two-Syllable Words", 3)})
         Assert.AreEqual({"5", "0", "Absent"}, {Cell(stats, "Multisyllabic Words", 1), Cell(stats, "Monosyllabic Words", 1), Cell(stats, "Monosyllabic Words", 3)})
+        ' A phoneme whose onset cell is empty (DBNull) begins no syllable, whatever the row above holds.
+        Dim ng As DataRow = Analysis.Definitions_EnglishDataSet.Tables("Phonemes").Select("IPA = 'ŋ'")(0)
+        ng("Initial") = DBNull.Value
+        Try
+            Analyse("sɪŋəɹi", "sɪŋəɹi", "ə.gɛnst", "ə.gɛnst")
+            Assert.AreEqual("CVC.V.CV", Word(0, 2))
+            Assert.AreEqual({"0", "1"}, {Word(1, 7), Word(1, 9)}, "ə.gɛnst: its final CCC is not medial")
+        Finally
+            ng("Initial") = ""
+        End Try
     End Sub
 
     <Test>
@@ -107,6 +132,9 @@ Public Class AnalysisTests
         Assert.AreEqual({"na", "ba", "I", "D"}, {Convert.ToString(de.Rows(0).Cells(0).Value), Convert.ToString(de.Rows(0).Cells(1).Value), Convert.ToString(de.Rows(0).Cells(4).Value), Convert.ToString(de.Rows(0).Cells(8).Value)})
         Assert.AreEqual({"", "na", "F"}, {Convert.ToString(de.Rows(1).Cells(0).Value), Convert.ToString(de.Rows(1).Cells(1).Value), Convert.ToString(de.Rows(1).Cells(4).Value)})
         Assert.AreEqual("n", Cell(ipa, "b", 10))
+        ' kt for kat: an utterance without a vowel has no onset or coda to compare, so t is not deleted.
+        Analyse("kt", "kat", "ba.na", "ba.na")
+        Assert.AreEqual("", Cell(ipa, "t", 12))
     End Sub
 
     <Test>

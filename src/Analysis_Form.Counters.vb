@@ -58,11 +58,8 @@ Partial Public Class Analysis_Form
     ''' parameter hides this field.
     ''' </summary>
     Dim Sender As String = ""
-    Dim Illegal As Boolean = False
-    Dim Strength As Integer = 0
-    Dim Sender1 As String = ""
     Dim NumberVowels_FilterDiphthongs_2 As Integer = 0
-    Dim RowNo18 As Integer = 0
+    Dim RowNumber_TargetandUtteranceDefined As Integer = 0
     Dim Rownumber_RuleList As Integer = 0
     Dim RowNumber_CompareTargetandUtterance As Integer = 0
 

@@ -14,17 +14,13 @@ Partial Public Class Analysis_Form
         Dim ConsonantHarmonyBinder As Integer
 
         '///////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////////
-        Dim SonorantGlideMaker As Integer
         Dim Br As Integer
         Dim CSP As Integer
         Dim I As Integer
         '/////////////////////////////////////////////////////////////////////////////////////////
         Dim NumberOfPreboundaryConsonants_Harmonized_Consonants As Integer
-        Dim RowNo19 As Integer
-        Dim RowNo2 As Integer
         Dim TrueOrFalse As Boolean
         Dim TargetWordNext As String
-        Dim SyllableNo As Integer
         Dim N As Integer
         Dim NextCharacter As String
         Dim RemainingPartOfWord As String
@@ -49,11 +45,9 @@ Partial Public Class Analysis_Form
         Dim Jy As Integer
 
         ReduplicationCounter_Total = 0
-        SonorantGlideMaker = 2
         SegOne = 0
-        RowNo19 = 0
-        RowNo17 = 0
-        ' Rows 0 through count-2 are read. RowNo17 must follow Rx because SyllableCounter reads
+        RowNumber_SyllableCounter = 0
+        ' Rows 0 through count-2 are read. RowNumber_SyllableCounter must follow Rx because SyllableCounter reads
         ' the row it points to.
         For Rx = 1 To DataGridView1RowCount - 1
             SyllableCounter()
@@ -62,7 +56,7 @@ Partial Public Class Analysis_Form
                 SC_Start = 1
                 StartOfNextSyllable = SC_Start
 
-                TargetWord_2 = Form1.DataGridView1.Rows(RowNo17).Cells(0).Value
+                TargetWord_2 = Form1.DataGridView1.Rows(RowNumber_SyllableCounter).Cells(0).Value
                 SyllableCounter()
                 NextCharacter = Mid(TargetWord_2, StartOfNextSyllable, 1)
 
@@ -106,8 +100,8 @@ Partial Public Class Analysis_Form
             End If
             ' Written for every row, 0 for one-syllable words, and read back by the harmony pass
             ' below.
-            Form1.DataGridView1.Rows(RowNo17).Cells(13).Value = ReduplicationCounter
-            RowNo17 = RowNo17 + 1
+            Form1.DataGridView1.Rows(RowNumber_SyllableCounter).Cells(13).Value = ReduplicationCounter
+            RowNumber_SyllableCounter = RowNumber_SyllableCounter + 1
         Next Rx
         '/////////////////////////////////////////////////////////////////////////////////////////
         'In this segment we will be counting the number of Harmonized consonants in each syllable of the word
@@ -120,16 +114,14 @@ Partial Public Class Analysis_Form
         ConsonantHarmonyCounter_V_Inclusive = 0
         NumberOfPreboundaryConsonants_Harmonized_Consonants = 0
         NumberOfHarmonizedVowels_Inclusive = 0
-        RowNo2 = 0
-        ' Reset because the first pass left RowNo17 past the last row and SyllableCounter reads
+        ' Reset because the first pass left RowNumber_SyllableCounter past the last row and SyllableCounter reads
         ' it.
-        RowNo17 = 0
+        RowNumber_SyllableCounter = 0
         For Ry = 1 To DataGridView1RowCount - 1
-            TargetWord_2 = Form1.DataGridView1.Rows(RowNo17).Cells(0).Value
+            TargetWord_2 = Form1.DataGridView1.Rows(RowNumber_SyllableCounter).Cells(0).Value
             CSP = 1
             ConsonantHarmonyCounter_CV_Inclusive = 0
             ConsonantHarmonyCounter_V_Inclusive = 0
-            SyllableNo = 1
             StartCharPos = 1
 
             NumberofSyllables = 1
@@ -140,7 +132,7 @@ Partial Public Class Analysis_Form
                 TrueOrFalse = False
                 TargetWord_GetCV_Value_2 = TargetWord_2
                 StartCharPos = CSP
-                ' CV_Value5 must describe the character at CSP before the C or V test below.
+                ' CV_Value must describe the character at CSP before the C or V test below.
                 GetCV_Value_2()
                 V1 = Mid(TargetWord_2, CSP, 1)
 
@@ -159,19 +151,19 @@ Partial Public Class Analysis_Form
                             ' TrueOrFalse limits each character position to one count, however
                             ' many later matches it has. A position is compared with every later
                             ' character of the word, including those in its own syllable.
-                            If (CV_Value5 = "C") AndAlso (TrueOrFalse = False) Then
+                            If (CV_Value = "C") AndAlso (TrueOrFalse = False) Then
                                 ConsonantHarmonyCounter_CV_Inclusive = ConsonantHarmonyCounter_CV_Inclusive + 1
                                 NumberOfPreboundaryConsonants_Harmonized_Consonants = NumberOfPreboundaryConsonants_Harmonized_Consonants + 1
                                 TrueOrFalse = True
                                 ' When Cells(3) is below 2 the match moves from the multi-syllable
                                 ' total to ConsonantHarmonyBinder. The +1 and -1 cancel, and the
                                 ' per-word counter keeps its +1.
-                                If Form1.DataGridView1.Rows(RowNo17).Cells(3).Value < 2 Then
+                                If Form1.DataGridView1.Rows(RowNumber_SyllableCounter).Cells(3).Value < 2 Then
                                     ConsonantHarmonyBinder = ConsonantHarmonyBinder + 1
                                     NumberOfPreboundaryConsonants_Harmonized_Consonants = NumberOfPreboundaryConsonants_Harmonized_Consonants - 1
                                 End If
                             End If
-                            If (CV_Value5 = "V") AndAlso (TrueOrFalse = False) Then
+                            If (CV_Value = "V") AndAlso (TrueOrFalse = False) Then
                                 ConsonantHarmonyCounter_V_Inclusive = ConsonantHarmonyCounter_V_Inclusive + 1
                                 NumberOfHarmonizedVowels_Inclusive = NumberOfHarmonizedVowels_Inclusive + 1
                                 TrueOrFalse = True
@@ -189,9 +181,9 @@ Partial Public Class Analysis_Form
             ' vowel match, so Cells(11) and Cells(12) both get 1 - 1 = 0. Reduplications count
             ' pairs of syllables and matches count positions, so "ba.ba.ba.ba" (6 pairs, 3 matches)
             ' would go below 0; it gets 0.
-            Form1.DataGridView1.Rows(RowNo17).Cells(11).Value = Math.Max(0, ConsonantHarmonyCounter_CV_Inclusive - CInt(Form1.DataGridView1.Rows(RowNo17).Cells(13).Value))
-            Form1.DataGridView1.Rows(RowNo17).Cells(12).Value = Math.Max(0, ConsonantHarmonyCounter_V_Inclusive - CInt(Form1.DataGridView1.Rows(RowNo17).Cells(13).Value))
-            RowNo17 = RowNo17 + 1
+            Form1.DataGridView1.Rows(RowNumber_SyllableCounter).Cells(11).Value = Math.Max(0, ConsonantHarmonyCounter_CV_Inclusive - CInt(Form1.DataGridView1.Rows(RowNumber_SyllableCounter).Cells(13).Value))
+            Form1.DataGridView1.Rows(RowNumber_SyllableCounter).Cells(12).Value = Math.Max(0, ConsonantHarmonyCounter_V_Inclusive - CInt(Form1.DataGridView1.Rows(RowNumber_SyllableCounter).Cells(13).Value))
+            RowNumber_SyllableCounter = RowNumber_SyllableCounter + 1
         Next Ry
         '//////////////////////////////////////////////////////////////
         '//////////////////////////////////////////////////////////////
@@ -222,21 +214,19 @@ Partial Public Class Analysis_Form
         StatisticsDataGridView.Rows(14).Cells(2).Value = FormatPercent(FreqHarmonizedConsMonoSyl)
     End Sub
     ''' <summary>
-    ''' Copies column 2 of row RowNo15 into FilteredCV without its dots, e.g. "ab.c" becomes "abc";
+    ''' Copies column 2 of row RowNumber_SyllableBoundaryFilter into FilteredCV without its dots, e.g. "ab.c" becomes "abc";
     ''' an empty cell gives "".
     ''' </summary>
     Public Sub SyllableBoundaryFilter()
         '////////////////////////////////////////////////////////////
         '////////////////////////////////////////////////////////////
         Dim CurrentCharacter_Filter As String
-        Dim LenPartialString_1 As Integer
         Dim CharPos_Filter As Integer
         FilteredCV = ""
         CharPos_Filter = 1
 
-        For I = 1 To Len(Form1.DataGridView1.Rows(RowNo15).Cells(2).Value)
-            CurrentCharacter_Filter = Mid(Form1.DataGridView1.Rows(RowNo15).Cells(2).Value, CharPos_Filter, 1)
-            LenPartialString_1 = Len(FilteredCV)
+        For I = 1 To Len(Form1.DataGridView1.Rows(RowNumber_SyllableBoundaryFilter).Cells(2).Value)
+            CurrentCharacter_Filter = Mid(Form1.DataGridView1.Rows(RowNumber_SyllableBoundaryFilter).Cells(2).Value, CharPos_Filter, 1)
             If CurrentCharacter_Filter = "." Then
                 FilteredCV = FilteredCV
             Else
@@ -246,7 +236,7 @@ Partial Public Class Analysis_Form
         Next I
     End Sub
     ''' <summary>
-    ''' Counts the dots in column 1 of row RowNo16 when Sender is "SyllableExtractor", otherwise in
+    ''' Counts the dots in column 1 of row RowNumber_BoundaryCounter when Sender is "SyllableExtractor", otherwise in
     ''' column 0. The syllable count is BoundaryCount + 1.
     ''' </summary>
     Public Sub BoundaryCounter()
@@ -257,11 +247,11 @@ Partial Public Class Analysis_Form
 
         NumberOfBoundaries = 1
         If Sender = "SyllableExtractor" Then
-            LengthOfTargetWord = Len(Form1.DataGridView1.Rows(RowNo16).Cells(1).Value)
-            TargetWord = Form1.DataGridView1.Rows(RowNo16).Cells(1).Value
+            LengthOfTargetWord = Len(Form1.DataGridView1.Rows(RowNumber_BoundaryCounter).Cells(1).Value)
+            TargetWord = Form1.DataGridView1.Rows(RowNumber_BoundaryCounter).Cells(1).Value
         Else
-            LengthOfTargetWord = Len(Form1.DataGridView1.Rows(RowNo16).Cells(0).Value)
-            TargetWord = Form1.DataGridView1.Rows(RowNo16).Cells(0).Value
+            LengthOfTargetWord = Len(Form1.DataGridView1.Rows(RowNumber_BoundaryCounter).Cells(0).Value)
+            TargetWord = Form1.DataGridView1.Rows(RowNumber_BoundaryCounter).Cells(0).Value
         End If
         BoundaryCount = 0
         For I = 1 To LengthOfTargetWord
@@ -426,7 +416,7 @@ Partial Public Class Analysis_Form
         End If
     End Sub
     ''' <summary>
-    ''' Classifies the character at StartCharPos of TargetWord_GetCV_Value_2 into CV_Value5 using
+    ''' Classifies the character at StartCharPos of TargetWord_GetCV_Value_2 into CV_Value using
     ''' the IPA definitions grid; callers set both fields first.
     ''' </summary>
     Public Sub GetCV_Value_2()
@@ -438,19 +428,17 @@ Partial Public Class Analysis_Form
         Dim Row As Integer
         Dim CurrentCharacter_1 As String
         Dim Phonemes As String
-        Dim CharCounter As Integer
         NumberOfRows_DefsTable = IPA_DefsDataGridView.Rows.Count
         Length_TargetWord = Len(TargetWord_GetCV_Value_2)
-        CharCounter = 1
         CurrentCharacter_1 = Mid(TargetWord_GetCV_Value_2, StartCharPos, 1)
         Row = 0
 
         ' Scans table rows 0 to count-2 without stopping, so the last matching row wins. When no
-        ' row matches, CV_Value5 keeps the value from the previous call.
+        ' row matches, CV_Value keeps the value from the previous call.
         For I = 1 To NumberOfRows_DefsTable - 1
             Phonemes = IPA_DefsDataGridView.Rows(Row).Cells(0).Value
             If CurrentCharacter_1 = Phonemes Then
-                CV_Value5 = IPA_DefsDataGridView.Rows(Row).Cells(1).Value
+                CV_Value = IPA_DefsDataGridView.Rows(Row).Cells(1).Value
             End If
 
             Row = Row + 1
@@ -460,7 +448,7 @@ Partial Public Class Analysis_Form
         If Length_TargetWord > 1 Then
             If CurrentCharacter_1 = "d" Then
                 If Mid(TargetWord_GetCV_Value_2, StartCharPos + 1, 1) = "ʒ" Then
-                    CV_Value5 = "C"
+                    CV_Value = "C"
                 End If
             End If
 
@@ -470,21 +458,21 @@ Partial Public Class Analysis_Form
                 If CurrentCharacter_1 = "ʒ" Then
 
                     If Mid(TargetWord_GetCV_Value_2, StartCharPos - 1, 1) = "d" Then
-                        CV_Value5 = ""
+                        CV_Value = ""
                     End If
                 End If
             End If
 
             If CurrentCharacter_1 = "t" Then
                 If Mid(TargetWord_GetCV_Value_2, StartCharPos + 1, 1) = "ʃ" Then
-                    CV_Value5 = "C"
+                    CV_Value = "C"
                 End If
             End If
 
             If StartCharPos > 1 Then
                 If CurrentCharacter_1 = "ʃ" Then
                     If Mid(TargetWord_GetCV_Value_2, StartCharPos - 1, 1) = "t" Then
-                        CV_Value5 = ""
+                        CV_Value = ""
                     End If
                 End If
             End If
@@ -502,7 +490,7 @@ Partial Public Class Analysis_Form
         StartCharPos = 1
         For Each P In TargetWord_GetCV_Value_2
             GetCV_Value_2()
-            Syllable_SyllableShape = Syllable_SyllableShape + CV_Value5
+            Syllable_SyllableShape = Syllable_SyllableShape + CV_Value
             StartCharPos += 1
         Next P
     End Sub
@@ -555,7 +543,7 @@ Partial Public Class Analysis_Form
         S_Dot = 0
         Dim TargetWord_SyllableNoBoundary As String
         Dim EachCharacter As Char
-        TargetWord_SyllableNoBoundary = Convert.ToString(Form1.DataGridView1.Rows(RowNo17).Cells(0).Value)
+        TargetWord_SyllableNoBoundary = Convert.ToString(Form1.DataGridView1.Rows(RowNumber_SyllableCounter).Cells(0).Value)
         For Each EachCharacter In TargetWord_SyllableNoBoundary
             If EachCharacter = "." Then
                 S_Dot = S_Dot + 1
@@ -568,7 +556,6 @@ Partial Public Class Analysis_Form
         Dim DataGridView1RowCount As Integer
         Dim RowNo4 As Integer
         Dim RowNo1 As Integer
-        Dim RowNo3 As Integer
         Dim DeletionAndEpenthesis As Integer
         Dim TargetUtteranceBoundaryCount_c3 As Integer
         Dim UtteranceBoundaryCount_c3 As Integer
@@ -584,24 +571,24 @@ Partial Public Class Analysis_Form
         IPAdefsDataSet.DeletionEpenthesisSubstitutions.Rows.Clear()
         DeletionEpenthesis_Substitutions.Update()
         For RowNo1 = 1 To DataGridView1RowCount
-            RowNo18 = RowNo4
+            RowNumber_TargetandUtteranceDefined = RowNo4
             TargetandUtteranceDefined()
             If TargetandUtteranceDefined_TrueFalse = True Then
-                RowNo16 = RowNo4
+                RowNumber_BoundaryCounter = RowNo4
                 Sender = "SyllableExtractor"
                 BoundaryCounter()
                 TargetUtteranceBoundaryCount_c3 = BoundaryCount + 1
                 Sender = "SyllableExtractor1"
                 BoundaryCounter()
-                RowNo3 = BoundaryCount + 1
+                UtteranceBoundaryCount_c3 = BoundaryCount + 1
                 ' Cells(16) gets D when column 1 has more syllables than column 0, E when it has
                 ' fewer, and 0 when they match. Rows that fail the defined check keep their old
                 ' Cells(16).
-                If TargetUtteranceBoundaryCount_c3 <> RowNo3 Then
-                    If TargetUtteranceBoundaryCount_c3 > RowNo3 Then
+                If TargetUtteranceBoundaryCount_c3 <> UtteranceBoundaryCount_c3 Then
+                    If TargetUtteranceBoundaryCount_c3 > UtteranceBoundaryCount_c3 Then
                         Form1.DataGridView1.Rows(RowNo4).Cells(16).Value = "D"
                     End If
-                    If TargetUtteranceBoundaryCount_c3 < RowNo3 Then
+                    If TargetUtteranceBoundaryCount_c3 < UtteranceBoundaryCount_c3 Then
                         Form1.DataGridView1.Rows(RowNo4).Cells(16).Value = "E"
                     End If
                 Else
@@ -641,7 +628,7 @@ Partial Public Class Analysis_Form
             RowNo = 0
             RowNo12 = 0
             For RowNo1 = 1 To DataGridView1RowCount
-                RowNo18 = RowNo
+                RowNumber_TargetandUtteranceDefined = RowNo
                 TargetandUtteranceDefined()
                 If TargetandUtteranceDefined_TrueFalse = True Then
                     IllegalSyllableShape = Form1.DataGridView1.Rows(RowNo).Cells(15).Value
@@ -649,7 +636,7 @@ Partial Public Class Analysis_Form
                         If IllegalSyllableShape = "X" Then
                         Else
 
-                            Dim RowNo2 As Integer
+                            Dim SyllableCount As Integer
                             Dim TargetWord_2 As String
                             Dim Syllable_SyllableShape_FirstPosit As String
                             Dim CurrentCharacter As String
@@ -657,20 +644,20 @@ Partial Public Class Analysis_Form
                             Dim SylBoundaryStop As Integer
 
                             TargetWord_2 = Form1.DataGridView1.Rows(RowNo).Cells(ColNo).Value
-                            RowNo16 = RowNo
+                            RowNumber_BoundaryCounter = RowNo
                             BoundaryCounter()
-                            RowNo2 = BoundaryCount + 1
+                            SyllableCount = BoundaryCount + 1
 
                             SylBoundaryStart = 1
                             SylBoundaryStop = 1
                             CurrentCharacter = Mid(TargetWord_2, SylBoundaryStart, 1)
 
                             'This segment of code writes the target syllables into the designated column
-                            For I = 1 To RowNo2
-                                If RowNo2 = 1 Then
+                            For I = 1 To SyllableCount
+                                If SyllableCount = 1 Then
                                     TargetSyllable = TargetWord_2
                                 Else
-                                    If I < RowNo2 Then
+                                    If I < SyllableCount Then
                                         Do Until CurrentCharacter = "."
                                             SylBoundaryStop = SylBoundaryStop + 1
                                             CurrentCharacter = Mid(TargetWord_2, SylBoundaryStop, 1)
@@ -689,7 +676,7 @@ Partial Public Class Analysis_Form
                                 If I = 1 Then
                                     Syllable_SyllableShape_FirstPosit = "I"
                                 ElseIf I > 1 Then
-                                    If I = RowNo2 Then
+                                    If I = SyllableCount Then
                                         Syllable_SyllableShape_FirstPosit = "F"
                                     Else
                                         Syllable_SyllableShape_FirstPosit = "M"

@@ -288,13 +288,13 @@ Partial Public Class Analysis_Form
         StartCharPos = 1                                                                    'set starting position to first character in text
         For Each ComponentChar As Char In TargetWord_GetCV_Value_2                            'if the character is a V then set this as the vowel position
 
-            GetCV_Value_2()                                                                 'Determine the CV value for each unit of text as returned and set the CV_Vlue5 variable to this CV value
-            If CV_Value5 = "V" Then                                                         'if a V then set PositionofVowel variable to this position in the string
+            GetCV_Value_2()                                                                 'Determine the CV value for each unit of text as returned and set the CV_Value variable to this CV value
+            If CV_Value = "V" Then                                                         'if a V then set PositionofVowel variable to this position in the string
                 PositionofVowel = StartCharPos
             End If
             ' A syllable made of one consonant gets position 2, one past its only character, so
             ' the whole string counts as onset: "k" gives 2, and Mid(s, 1, 1) returns "k".
-            If Len(TargetWord_GetCV_Value_2) = 1 And CV_Value5 = "C" Then
+            If Len(TargetWord_GetCV_Value_2) = 1 And CV_Value = "C" Then
                 PositionofVowel = 2                                                         'if not a v but a C and only a vowel then this is a postion following
             End If                                                                          'the consonant
             StartCharPos += 1                                                               'increment character counter as CVvalue returned has advanced to next position
@@ -374,11 +374,8 @@ Partial Public Class Analysis_Form
     ''' </summary>
     Public Sub FilterRuleList()                                                           'remove the unvoiced Affricates ("tʃ"," d͡ʒ") as only their voiced counterparts need
         Dim UtteranceItemCurrent As String = ""
-        Dim RowCounter, RowCounterIPA_DefsDataGridView, RowCounterClusters As Integer
-        Dim PhonemeItemNotRequired As String
-        RowCounter = 0
+        Dim RowCounterIPA_DefsDataGridView As Integer
         RowCounterIPA_DefsDataGridView = IPA_DefsDataGridView.Rows.Count - 1
-        RowCounterClusters = ClustersDataGridView.Rows.Count - 1
         Dim RowCounterCurrentOrdered As Integer = CurrentDataGridView_OrderedRuleList.Rows.Count - 1
         Dim i, j As Integer
         Dim IKey As String
@@ -386,7 +383,6 @@ Partial Public Class Analysis_Form
         Dim NewKeyFirstChar As String 'if first positionis not none then first char is not equal to space or digit so extract first 3 characters
         Dim LengthOfMissingUtteranceMore As String = ""
         Dim j_Counter As Integer = 0
-        PhonemeItemNotRequired = ""
         ' One pass is made for each of the three columns written by OrderedRuleList, and
         ' ColumnNumber_FilterRuleList ends three past its starting value.
         For ColumnCounter As Integer = 1 To 3
@@ -465,7 +461,6 @@ Partial Public Class Analysis_Form
                     Dim AffricateSecondChar As String = ""
                     Dim AffricateFound As Boolean = False
                     Dim AffricateDeleted As Boolean = False
-                    Dim CharLengthCurrent As Integer = 1
                     LengthOfMissingUtteranceMore = ""
                     For jjj As Integer = 1 To Len(UtteranceItemCurrent)
                         NewKeyFirstChar = Mid(UtteranceItemCurrent, k, 1)

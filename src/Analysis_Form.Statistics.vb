@@ -132,55 +132,55 @@ Partial Public Class Analysis_Form
 
         Dim DataGridViewCount As Integer = Form1.DataGridView1.Rows.Count
 
-        RowNo15 = 0
+        RowNumber_SyllableBoundaryFilter = 0
         For Reading = 1 To DataGridViewCount - 1
-            ' FilteredCV is read straight after SyllableBoundaryFilter, while RowNo15 points at
+            ' FilteredCV is read straight after SyllableBoundaryFilter, while RowNumber_SyllableBoundaryFilter points at
             ' the current row.
             SyllableBoundaryFilter()
             ' Only the first three letters decide an initial cluster, so a word shorter than three
             ' letters never matches.
             SearchItem = Mid(FilteredCV, 1, 3)
-            Form1.DataGridView1.Rows(RowNo15).Cells(4).Value = 0
-            Form1.DataGridView1.Rows(RowNo15).Cells(5).Value = 0
+            Form1.DataGridView1.Rows(RowNumber_SyllableBoundaryFilter).Cells(4).Value = 0
+            Form1.DataGridView1.Rows(RowNumber_SyllableBoundaryFilter).Cells(5).Value = 0
             If SearchItem = "CCV" Then
-                Form1.DataGridView1.Rows(RowNo15).Cells(4).Value = 1
+                Form1.DataGridView1.Rows(RowNumber_SyllableBoundaryFilter).Cells(4).Value = 1
             End If
             If SearchItem = "CCC" Then
-                Form1.DataGridView1.Rows(RowNo15).Cells(5).Value = 1
+                Form1.DataGridView1.Rows(RowNumber_SyllableBoundaryFilter).Cells(5).Value = 1
             End If
-            RowNo15 += 1
+            RowNumber_SyllableBoundaryFilter += 1
         Next
 
-        RowNo15 = 0
+        RowNumber_SyllableBoundaryFilter = 0
         For Reading = 1 To DataGridViewCount - 1
             SyllableBoundaryFilter()
-            Form1.DataGridView1.Rows(RowNo15).Cells(8).Value = 0
-            Form1.DataGridView1.Rows(RowNo15).Cells(9).Value = 0
+            Form1.DataGridView1.Rows(RowNumber_SyllableBoundaryFilter).Cells(8).Value = 0
+            Form1.DataGridView1.Rows(RowNumber_SyllableBoundaryFilter).Cells(9).Value = 0
             ' A word needs more than three letters here, so a bare three-letter "VCC" is not
             ' counted as final. Mid from Len - 2 takes the last three letters, e.g. letters 4 to 6
             ' of "CVCVCC" give "VCC".
             If Len(FilteredCV) > 3 Then
                 SearchItem = Mid(FilteredCV, Len(FilteredCV) - 2, 3)
                 If SearchItem = "VCC" Then
-                    Form1.DataGridView1.Rows(RowNo15).Cells(8).Value = 1
+                    Form1.DataGridView1.Rows(RowNumber_SyllableBoundaryFilter).Cells(8).Value = 1
                 End If
                 If SearchItem = "CCC" Then
-                    Form1.DataGridView1.Rows(RowNo15).Cells(9).Value = 1
+                    Form1.DataGridView1.Rows(RowNumber_SyllableBoundaryFilter).Cells(9).Value = 1
                 End If
             End If
-            RowNo15 += 1
+            RowNumber_SyllableBoundaryFilter += 1
         Next
 
         v = 1
-        RowNo15 = 0
+        RowNumber_SyllableBoundaryFilter = 0
         For Reading = 1 To DataGridViewCount - 1
             SyllableBoundaryFilter()
             CountMe = Len(FilteredCV)
             SearchItem = Mid(FilteredCV, 1, CountMe)
             v = 1
-            Form1.DataGridView1.Rows(RowNo15).Cells(6).Value = 0
-            Form1.DataGridView1.Rows(RowNo15).Cells(7).Value = 0
-            syllables = Form1.DataGridView1.Rows(RowNo15).Cells(3).Value
+            Form1.DataGridView1.Rows(RowNumber_SyllableBoundaryFilter).Cells(6).Value = 0
+            Form1.DataGridView1.Rows(RowNumber_SyllableBoundaryFilter).Cells(7).Value = 0
+            syllables = Form1.DataGridView1.Rows(RowNumber_SyllableBoundaryFilter).Cells(3).Value
             ' Medial clusters are only looked for in words with more than one syllable in cell 3.
             ' Each flag is 0 or 1, so a word with two medial clusters counts once.
             If syllables > 1 Then
@@ -188,15 +188,15 @@ Partial Public Class Analysis_Form
                     ' Near the end, Mid returns fewer than four letters, which never match, so the
                     ' window cannot run past the word.
                     Val3 = Mid(SearchItem, v, 4)
-                    If Val3 = "VCCV" Then Form1.DataGridView1.Rows(RowNo15).Cells(6).Value = 1
+                    If Val3 = "VCCV" Then Form1.DataGridView1.Rows(RowNumber_SyllableBoundaryFilter).Cells(6).Value = 1
                     ' The v > 1 check keeps a word-initial "CCCV" out of the medial count, and the
                     ' v + 3 < CountMe check a word-final "VCCC".
-                    If Val3 = "CCCV" AndAlso v > 1 Then Form1.DataGridView1.Rows(RowNo15).Cells(7).Value = 1
-                    If Val3 = "VCCC" AndAlso v + 3 < CountMe Then Form1.DataGridView1.Rows(RowNo15).Cells(7).Value = 1
+                    If Val3 = "CCCV" AndAlso v > 1 Then Form1.DataGridView1.Rows(RowNumber_SyllableBoundaryFilter).Cells(7).Value = 1
+                    If Val3 = "VCCC" AndAlso v + 3 < CountMe Then Form1.DataGridView1.Rows(RowNumber_SyllableBoundaryFilter).Cells(7).Value = 1
                     v += 1
                 Next
             End If
-            RowNo15 += 1
+            RowNumber_SyllableBoundaryFilter += 1
         Next
 
         InitialCCTotal = 0
@@ -205,45 +205,45 @@ Partial Public Class Analysis_Form
         MedialCCCTotal = 0
         FinalCCTotal = 0
         FinalCCCTotal = 0
-        RowNo15 = 0
+        RowNumber_SyllableBoundaryFilter = 0
         For Reading = 1 To DataGridViewCount - 1
-            InitialCCTotal += Form1.DataGridView1.Rows(RowNo15).Cells(4).Value
-            RowNo15 += 1
+            InitialCCTotal += Form1.DataGridView1.Rows(RowNumber_SyllableBoundaryFilter).Cells(4).Value
+            RowNumber_SyllableBoundaryFilter += 1
         Next
         StatisticsDataGridView.Rows(5).Cells(1).Value = InitialCCTotal
 
-        RowNo15 = 0
+        RowNumber_SyllableBoundaryFilter = 0
         For Reading = 1 To DataGridViewCount - 1
-            InitialCCCTotal += Form1.DataGridView1.Rows(RowNo15).Cells(5).Value
-            RowNo15 += 1
+            InitialCCCTotal += Form1.DataGridView1.Rows(RowNumber_SyllableBoundaryFilter).Cells(5).Value
+            RowNumber_SyllableBoundaryFilter += 1
         Next
         StatisticsDataGridView.Rows(6).Cells(1).Value = InitialCCCTotal
 
-        RowNo15 = 0
+        RowNumber_SyllableBoundaryFilter = 0
         For Reading = 1 To DataGridViewCount - 1
-            MedialCCTotal += Form1.DataGridView1.Rows(RowNo15).Cells(6).Value
-            RowNo15 += 1
+            MedialCCTotal += Form1.DataGridView1.Rows(RowNumber_SyllableBoundaryFilter).Cells(6).Value
+            RowNumber_SyllableBoundaryFilter += 1
         Next
         StatisticsDataGridView.Rows(7).Cells(1).Value = MedialCCTotal
 
-        RowNo15 = 0
+        RowNumber_SyllableBoundaryFilter = 0
         For Reading = 1 To DataGridViewCount - 1
-            MedialCCCTotal += Form1.DataGridView1.Rows(RowNo15).Cells(7).Value
-            RowNo15 += 1
+            MedialCCCTotal += Form1.DataGridView1.Rows(RowNumber_SyllableBoundaryFilter).Cells(7).Value
+            RowNumber_SyllableBoundaryFilter += 1
         Next
         StatisticsDataGridView.Rows(8).Cells(1).Value = MedialCCCTotal
 
-        RowNo15 = 0
+        RowNumber_SyllableBoundaryFilter = 0
         For Reading = 1 To DataGridViewCount - 1
-            FinalCCTotal += Form1.DataGridView1.Rows(RowNo15).Cells(8).Value
-            RowNo15 += 1
+            FinalCCTotal += Form1.DataGridView1.Rows(RowNumber_SyllableBoundaryFilter).Cells(8).Value
+            RowNumber_SyllableBoundaryFilter += 1
         Next
         StatisticsDataGridView.Rows(9).Cells(1).Value = FinalCCTotal
 
-        RowNo15 = 0
+        RowNumber_SyllableBoundaryFilter = 0
         For Reading = 1 To DataGridViewCount - 1
-            FinalCCCTotal += Form1.DataGridView1.Rows(RowNo15).Cells(9).Value
-            RowNo15 += 1
+            FinalCCCTotal += Form1.DataGridView1.Rows(RowNumber_SyllableBoundaryFilter).Cells(9).Value
+            RowNumber_SyllableBoundaryFilter += 1
         Next
         StatisticsDataGridView.Rows(10).Cells(1).Value = FinalCCCTotal
 
@@ -277,7 +277,7 @@ Partial Public Class Analysis_Form
 
         ' Syllable shape analysis
 
-        RowNo16 = 0
+        RowNumber_BoundaryCounter = 0
         NoV = 0
         NoVC = 0
         NoCV = 0
@@ -291,7 +291,7 @@ Partial Public Class Analysis_Form
             i = 1
             x = 1
             ' Cell 10 holds the word as a C/V pattern with dots between syllables.
-            DisplayMe = Form1.DataGridView1.Rows(RowNo16).Cells(10).Value
+            DisplayMe = Form1.DataGridView1.Rows(RowNumber_BoundaryCounter).Cells(10).Value
             WordLength = Len(DisplayMe)
             CV1 = 0
             Sender = "SyllableTypeCounter"
@@ -351,7 +351,7 @@ Partial Public Class Analysis_Form
                 Next
             End If
 
-            RowNo16 += 1
+            RowNumber_BoundaryCounter += 1
         Next
 
         StatisticsDataGridView.Rows(0).Cells(1).Value = NoC
@@ -361,7 +361,7 @@ Partial Public Class Analysis_Form
         StatisticsDataGridView.Rows(4).Cells(1).Value = NoCVC
         StatisticsDataGridView.Rows(25).Cells(1).Value = OtherSyllableShape
 
-        RowNo15 = 0
+        RowNumber_SyllableBoundaryFilter = 0
         TotalSyllables = NoC + NoV + NoCV + NoVC + NoCVC + OtherSyllableShape
         StatisticsDataGridView.Rows(18).Cells(1).Value = TotalSyllables
 
@@ -386,50 +386,50 @@ Partial Public Class Analysis_Form
         ThreeSylWords = 0
         FourPlusSylWords = 0
         MultiSyllabicWords = 0
-        RowNo15 = 0
+        RowNumber_SyllableBoundaryFilter = 0
         For Reading = 1 To DataGridViewCount - 1
-            If Form1.DataGridView1.Rows(RowNo15).Cells(3).Value = 1 Then
+            If Form1.DataGridView1.Rows(RowNumber_SyllableBoundaryFilter).Cells(3).Value = 1 Then
                 OneSylWords += 1
             End If
-            RowNo15 += 1
+            RowNumber_SyllableBoundaryFilter += 1
         Next
         StatisticsDataGridView.Rows(20).Cells(1).Value = OneSylWords
 
-        RowNo15 = 0
+        RowNumber_SyllableBoundaryFilter = 0
         For Reading = 1 To DataGridViewCount - 1
-            If Form1.DataGridView1.Rows(RowNo15).Cells(3).Value = 2 Then
+            If Form1.DataGridView1.Rows(RowNumber_SyllableBoundaryFilter).Cells(3).Value = 2 Then
                 TwoSylWords += 1
             End If
-            RowNo15 += 1
+            RowNumber_SyllableBoundaryFilter += 1
         Next
         StatisticsDataGridView.Rows(21).Cells(1).Value = TwoSylWords
 
-        RowNo15 = 0
+        RowNumber_SyllableBoundaryFilter = 0
         For Reading = 1 To DataGridViewCount - 1
-            If Form1.DataGridView1.Rows(RowNo15).Cells(3).Value = 3 Then
+            If Form1.DataGridView1.Rows(RowNumber_SyllableBoundaryFilter).Cells(3).Value = 3 Then
                 ThreeSylWords += 1
             End If
-            RowNo15 += 1
+            RowNumber_SyllableBoundaryFilter += 1
         Next
         StatisticsDataGridView.Rows(22).Cells(1).Value = ThreeSylWords
 
-        RowNo15 = 0
+        RowNumber_SyllableBoundaryFilter = 0
         For Reading = 1 To DataGridViewCount - 1
-            If Form1.DataGridView1.Rows(RowNo15).Cells(3).Value > 3 Then
+            If Form1.DataGridView1.Rows(RowNumber_SyllableBoundaryFilter).Cells(3).Value > 3 Then
                 FourPlusSylWords += 1
             End If
-            RowNo15 += 1
+            RowNumber_SyllableBoundaryFilter += 1
         Next
         StatisticsDataGridView.Rows(23).Cells(1).Value = FourPlusSylWords
 
-        RowNo15 = 0
+        RowNumber_SyllableBoundaryFilter = 0
         ' Row 16 repeats the one-syllable count also shown in row 20.
         StatisticsDataGridView.Rows(16).Cells(1).Value = OneSylWords
-        RowNo15 = 0
+        RowNumber_SyllableBoundaryFilter = 0
         MultiSyllabicWords = TwoSylWords + ThreeSylWords + FourPlusSylWords
         StatisticsDataGridView.Rows(17).Cells(1).Value = MultiSyllabicWords
 
-        RowNo15 = 0
+        RowNumber_SyllableBoundaryFilter = 0
         ' NoWords counts every row read, including words left at 0 syllables, so the word
         ' percentages need not add up to 100%.
         NoWords = DataGridViewCount - 1

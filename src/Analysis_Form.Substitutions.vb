@@ -2,16 +2,16 @@ Partial Public Class Analysis_Form
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Sets TargetandUtteranceDefined_TrueFalse for row RowNo18 of the word list: True only when
+    ''' Sets TargetandUtteranceDefined_TrueFalse for row RowNumber_TargetandUtteranceDefined of the word list: True only when
     ''' both the utterance (column 0) and the target (column 1) are defined, by the test
     ''' ErrorChecker makes (not DBNull, "" or " ").
     ''' </summary>
     Public Sub TargetandUtteranceDefined()
         TargetandUtteranceDefined_TrueFalse = True
         For ColNo As Integer = 0 To 1
-            If TypeName(Form1.DataGridView1.Rows(RowNo18).Cells(ColNo).Value) = "DBNull" Then
+            If TypeName(Form1.DataGridView1.Rows(RowNumber_TargetandUtteranceDefined).Cells(ColNo).Value) = "DBNull" Then
                 TargetandUtteranceDefined_TrueFalse = False
-            ElseIf Form1.DataGridView1.Rows(RowNo18).Cells(ColNo).Value = "" Or Form1.DataGridView1.Rows(RowNo18).Cells(ColNo).Value = " " Then
+            ElseIf Form1.DataGridView1.Rows(RowNumber_TargetandUtteranceDefined).Cells(ColNo).Value = "" Or Form1.DataGridView1.Rows(RowNumber_TargetandUtteranceDefined).Cells(ColNo).Value = " " Then
                 TargetandUtteranceDefined_TrueFalse = False
             End If
         Next
@@ -28,11 +28,11 @@ Partial Public Class Analysis_Form
         FilteredWord = Word_FilterDipthongs_2
         NumberVowels_FilterDiphthongs_2 = 0
         TargetWord_GetCV_Value_2 = FilteredWord
-        CV_Value5 = ""
+        CV_Value = ""
         For CharPos As Integer = 1 To Len(FilteredWord)
             StartCharPos = CharPos
             GetCV_Value_2()
-            If CV_Value5 = "V" Then NumberVowels_FilterDiphthongs_2 += 1
+            If CV_Value = "V" Then NumberVowels_FilterDiphthongs_2 += 1
         Next
     End Sub
 
@@ -74,7 +74,7 @@ Partial Public Class Analysis_Form
         Dim UtteranceSyllables(), TargetSyllables() As String
         Dim UtteranceSyllable, TargetSyllable_2 As Object
         For RowNo1 = 1 To DataGridView1RowCount
-            RowNo18 = RowNo
+            RowNumber_TargetandUtteranceDefined = RowNo
             TargetandUtteranceDefined()
             If TargetandUtteranceDefined_TrueFalse = True Then
                 IllegalSyllableShape = Form1.DataGridView1.Rows(RowNo).Cells(15).Value
@@ -147,9 +147,9 @@ Partial Public Class Analysis_Form
                         For CharPos As Integer = 1 To Len(TargetWord_GetCV_Value_2)
                             StartCharPos = CharPos
                             GetCV_Value_2()
-                            If CV_Value5 = "C" Or CV_Value5 = "V" And PreviousCV <> "V" Then Phonemes(W) &= " "
+                            If CV_Value = "C" Or CV_Value = "V" And PreviousCV <> "V" Then Phonemes(W) &= " "
                             Phonemes(W) &= Mid(TargetWord_GetCV_Value_2, CharPos, 1)
-                            PreviousCV = CV_Value5
+                            PreviousCV = CV_Value
                         Next
                     Next
                     TargetPhonemes = Split(Trim(Phonemes(0)), " ")

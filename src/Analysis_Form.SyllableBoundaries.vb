@@ -183,11 +183,11 @@ Partial Public Class Analysis_Form
     ''' </summary>
     Sub TransfertoTemp()
         Dim counter As Integer
-        Dim Rowcounter As Integer
+        Dim ColumnCounter As Integer
         Dim noRows As Integer
         noRows = Form1.DataGridView1.Rows.Count - 1
         counter = 0
-        Rowcounter = 0 'Reset pointer
+        ColumnCounter = 0 'Reset pointer
         TempDataGridView.Rows.Clear()
 
 
@@ -198,14 +198,14 @@ Partial Public Class Analysis_Form
 
                 ' Rows are added only during the first column pass. The second pass fills column 1
                 ' of those same rows.
-                If Rowcounter = 0 Then
+                If ColumnCounter = 0 Then
                     TempDataGridView.Rows.Add()
                 End If
 
-                TempDataGridView.Rows(counter).Cells(Rowcounter).Value = Form1.DataGridView1.Rows(counter).Cells(Rowcounter).Value
+                TempDataGridView.Rows(counter).Cells(ColumnCounter).Value = Form1.DataGridView1.Rows(counter).Cells(ColumnCounter).Value
                 counter = counter + 1
             Next
-            Rowcounter = Rowcounter + 1
+            ColumnCounter = ColumnCounter + 1
 
         Next
 
@@ -216,11 +216,11 @@ Partial Public Class Analysis_Form
     ''' </summary>
     Sub TransferFromTemp()
         Dim counter As Integer
-        Dim Rowcounter As Integer
+        Dim ColumnCounter As Integer
         Dim noRows As Integer
         noRows = Form1.DataGridView1.Rows.Count - 1
         counter = 0
-        Rowcounter = 0 'Reset pointer
+        ColumnCounter = 0 'Reset pointer
 
 
         For noColumns = 1 To 2
@@ -228,10 +228,10 @@ Partial Public Class Analysis_Form
 
             For count = 1 To noRows
 
-                Form1.DataGridView1.Rows(counter).Cells(Rowcounter).Value = TempDataGridView.Rows(counter).Cells(Rowcounter).Value
+                Form1.DataGridView1.Rows(counter).Cells(ColumnCounter).Value = TempDataGridView.Rows(counter).Cells(ColumnCounter).Value
                 counter = counter + 1
             Next
-            Rowcounter = Rowcounter + 1
+            ColumnCounter = ColumnCounter + 1
 
         Next
 
@@ -246,31 +246,31 @@ Partial Public Class Analysis_Form
 
         Dim ListCounter As Integer
         Dim noRows As Integer
-        Dim Rowcounter As Integer
+        Dim ColumnCounter As Integer
         Dim count As Integer
 
         noRows = Form1.DataGridView1.Rows.Count - 1
         ListCounter = 0
-        Rowcounter = 0 'Reset pointer
+        ColumnCounter = 0 'Reset pointer
 
         For noColumns = 1 To 2
             ListCounter = 0 ' Reset pointer to list to start of word list again.
             For count = 1 To CInt(noRows)
-                If TypeName(Form1.DataGridView1.Rows(ListCounter).Cells(Rowcounter).Value) = "DBNull" Then
+                If TypeName(Form1.DataGridView1.Rows(ListCounter).Cells(ColumnCounter).Value) = "DBNull" Then
 
                 Else
 
-                    Word_CheckIfSyllableBoundariesDefined = CType(Form1.DataGridView1.Rows(ListCounter).Cells(Rowcounter).Value, String)
+                    Word_CheckIfSyllableBoundariesDefined = CType(Form1.DataGridView1.Rows(ListCounter).Cells(ColumnCounter).Value, String)
                     Call CheckIfSyllableBoundariesDefined() 'Call the sub to check if syllable_boundaries exist and place the result in SyllableBoundariesDefined
                     If SyllableBoundariesDefined = True Then GoTo Nextrecord
                     If SyllableBoundariesDefined = False Then
 
 
-                        Word_FilterDipthongs_2 = CType(Form1.DataGridView1.Rows(ListCounter).Cells(Rowcounter).Value, String)
+                        Word_FilterDipthongs_2 = CType(Form1.DataGridView1.Rows(ListCounter).Cells(ColumnCounter).Value, String)
                         Call FilterDiphthongs_2()
                         If NumberVowels_FilterDiphthongs_2 > 1 Then 'No need to add syllable boundaries if the word only has one vowel.
                             TargetWord_GetCV_Value_2 = FilteredWord
-                            Call GetPositionoFirstVowel() 'Will Find position of the first vowel in the word
+                            Call GetPositionofFirstVowel() 'Will Find position of the first vowel in the word
                             Call GetPositionofSecondVowel() 'Will find the position of the second vowel in the word
                             'Set the positions of the current preceding and following vowels.
                             PositionofPrecedingVowel = PositionofFirstVowel
@@ -356,7 +356,7 @@ Nextpair:
                             Next
                             ' Only words with more than one vowel are written back. All other
                             ' cells keep their value.
-                            Form1.DataGridView1.Rows(ListCounter).Cells(Rowcounter).Value = FilteredWord
+                            Form1.DataGridView1.Rows(ListCounter).Cells(ColumnCounter).Value = FilteredWord
                         End If
 
                     End If
@@ -365,18 +365,16 @@ Nextrecord:
                 ListCounter = ListCounter + 1
 
             Next
-            Rowcounter = Rowcounter + 1
+            ColumnCounter = ColumnCounter + 1
 
         Next
     End Sub
     Sub CheckIfSyllableBoundariesDefined()
-        Dim Target3 As String
         Dim Target As Char
         SyllableBoundariesDefined = False
-        Target3 = Word_CheckIfSyllableBoundariesDefined
 
         ' Any "." anywhere in the word counts. An empty word gives False.
-        For Each Target In Target3
+        For Each Target In Word_CheckIfSyllableBoundariesDefined
             If CStr(Target) = "." Then SyllableBoundariesDefined = True
         Next
     End Sub
@@ -444,21 +442,19 @@ Nextrecord:
 
     End Sub
 
-    Sub GetPositionoFirstVowel()
+    Sub GetPositionofFirstVowel()
 
-        Dim counter As Integer
         Dim VowelFound As Boolean
-        counter = 0
         VowelFound = False
         ' This stays 1 when the word has no vowel.
         PositionofFirstVowel = 1
         StartCharPos = 1
 
         ' Actchar is never read. Only StartCharPos changes between the GetCV_Value_2 calls, and
-        ' CV_Value5 is read as the result. Positions are 1-based.
+        ' CV_Value is read as the result. Positions are 1-based.
         For Each Actchar As Char In FilteredWord ' Go through Lword and test if each character is a vowelc but slower than loop but both work fine
             GetCV_Value_2() 'GET VCC VALUE
-            If CV_Value5 = "V" Then
+            If CV_Value = "V" Then
                 If VowelFound = False Then
                     VowelFound = True
                     PositionofFirstVowel = StartCharPos
@@ -477,7 +473,7 @@ Nextrecord:
 
         For Each Actchar As Char In FilteredWord ' Go through Lword and test if each character is a vowelc but slower than loop but both work fine
             GetCV_Value_2() 'GET VCC VALUE
-            If CV_Value5 = "V" Then
+            If CV_Value = "V" Then
                 counter = counter + 1
 
                 If counter = 2 Then
@@ -490,7 +486,6 @@ Nextrecord:
     End Sub
     Sub GetPositionofNextVowel()
 
-        Dim Letter As String
         Dim counter As Integer
         Dim VowelFound As Boolean
         Dim pointer As Integer
@@ -503,12 +498,11 @@ Nextrecord:
         pointer = PositionofPrecedingVowel + 1
 
         For counter = pointer To Len(FilteredWord)
-            Letter = Mid(FilteredWord, pointer, 1)
             GetCV_Value_2()
 
             If VowelFound = False Then
 
-                If CV_Value5 = "V" Then
+                If CV_Value = "V" Then
                     PositionofFollowingVowel = StartCharPos
                     VowelFound = True
                 End If
@@ -690,7 +684,6 @@ Nextrecord:
         Dim count1 As Integer = 0
         Dim charCount As Integer
         Dim Character As String
-        Dim pointer As Integer
         Dim MaskChar As String
         Dim RealChar As String
         Dim vListEntries As Integer
@@ -723,7 +716,6 @@ Nextrecord:
 
             For h1 = 1 To length1
 
-                pointer = 1
                 Character = Mid(CurrentWord, charCount, 1)
                 vListPointer = 0
                 MaskChar = ""

@@ -35,12 +35,6 @@ Partial Public Class Analysis_Form
     Friend WithEvents EpenthesisDeletionDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
 
     ''' <summary>
-    ''' These grids are Public and not WithEvents, so no Handles clause can target them; any event
-    ''' on them has to be wired with AddHandler.
-    ''' </summary>
-    Public AffricatesTable_ForSelectedLanguage1 As System.Windows.Forms.DataGridView
-    Public AffricatesTable_ForSelectedLanguage2 As System.Windows.Forms.DataGridView
-    ''' <summary>
     ''' String fields start as Nothing, not as an empty string. Len and the &amp; operator treat
     ''' Nothing as empty, but calling a String method on it throws NullReferenceException.
     ''' </summary>
@@ -49,38 +43,26 @@ Partial Public Class Analysis_Form
     ''' Integer fields start at 0, and DataGridView row indices are zero-based, so when these serve
     ''' as row indices a 0 names the first row rather than meaning unset.
     ''' </summary>
-    Public RowNo15 As Integer
-    Public RowNo16 As Integer
+    Public RowNumber_SyllableBoundaryFilter As Integer
+    Public RowNumber_BoundaryCounter As Integer
     ''' <summary>
     ''' This field is Public, so code outside the form can read or overwrite it, and its value stays
     ''' until it is set again.
     ''' </summary>
     Public syllables As Integer
-    Public Value1 As String
     Public BoundaryCount As Integer
     Private Utterance_BoundaryCounter_2 As String
-    Public RowNo17 As Integer
-    Public TargetPhoneme As String
+    Public RowNumber_SyllableCounter As Integer
     Public StartCharPos As Integer
-    Public CV_Value5 As String
+    Public CV_Value As String
     Private TargetWord_GetCV_Value_2 As String
     Private IllegalSyllableShape As String
-    Private TargetCV_Value As String
-    Private IllegalSyllableRowNumber As Integer
     Private TargetSyllable As String
-    Private TargetSyllable_SyllableExtractor As String
-    Private UtteranceSyllable_SyllableExtractor As String
     Private Word_FilterDipthongs_2 As String
     Private FilteredWord As String
     Private TargetandUtteranceDefined_TrueFalse As Boolean
-    Private RowNumber_ClusterFilter As Integer
     Private TargetSyllable_ClusterFilter As String
     Private UtteranceSyllable_ClusterFilter As String
-    ''' <summary>
-    ''' A local variable named word in any method of this class hides this field; the field is then
-    ''' reachable only as Me.Word.
-    ''' </summary>
-    Private Word As String
     Private PositionofVowel As Integer
     Private PositionofFirstVowel As Integer
     Private PositionofSecondVowel As Integer
@@ -94,7 +76,6 @@ Partial Public Class Analysis_Form
     Private CurrentDatagridview As System.Windows.Forms.DataGridView
     Private Syllable_SyllableShape As String
     Private Onset As String
-    Private TargetCluster As String
     Private ClusterElements As Integer
     Private ClusterMatchFound As Boolean
     ''' <summary>

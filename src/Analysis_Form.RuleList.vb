@@ -342,11 +342,11 @@ Partial Public Class Analysis_Form
                 ' A cell with no matching Rule_List row keeps this "0". FilterRuleList later skips
                 ' the "0" and writes back an empty string.
                 CurrentDataGridView_OrderedRuleList.Rows(RownumberCurrentDatagridview).Cells(ColumnNumber_CurrentDataTable).Value = "0"
-                Dim CurrentItem As String = CStr(CurrentDataGridView_OrderedRuleList.Rows(RownumberCurrentDatagridview).Cells(0).Value)
+                Dim CurrentItem As String = CurrentDataGridView_OrderedRuleList.Rows(RownumberCurrentDatagridview).Cells(0).Value
                 Dim CurrentThirdColumnItem As String = ""
                 RowNumberRuleList = 0
                 For iRuleList As Integer = 1 To RowCountRuleList
-                    Dim ItemRuleList As String = CStr(Rule_List.Rows(RowNumberRuleList).Cells(0).Value)
+                    Dim ItemRuleList As String = Rule_List.Rows(RowNumberRuleList).Cells(0).Value
                     If CurrentItem = ItemRuleList And Not Rule_List.Rows(RowNumberRuleList).Cells(CounterThirdColumn).ValueType.Name = "DBNull" Then 'CounterThirdColumn is the column to be filtered to get the third input highest to first in order of significance
                         ' Each match is put in front of what was already collected, so the most
                         ' recent Rule_List entry comes first: rows for "k" holding "EP" and then
@@ -390,7 +390,7 @@ Partial Public Class Analysis_Form
             For PositionCounter As Integer = 1 To RowCounterCurrentOrdered                                'for every row in the current ordered datagridview
                 ' Cells holding DBNull are skipped and left unchanged.
                 If Not TypeName(CurrentDataGridView_OrderedRuleList.Rows(j_Counter).Cells(ColumnNumber_FilterRuleList).Value) = "DBNull" Then
-                    UtteranceItemCurrent = CStr(CurrentDataGridView_OrderedRuleList.Rows(j_Counter).Cells(ColumnNumber_FilterRuleList).Value)  'set the current utterance symbol to SymbolsArray value in current datagridview's current cell
+                    UtteranceItemCurrent = CurrentDataGridView_OrderedRuleList.Rows(j_Counter).Cells(ColumnNumber_FilterRuleList).Value  'set the current utterance symbol to SymbolsArray value in current datagridview's current cell
                     i = 1
                     LengthOfMissingUtteranceMore = ""
                     'if the current cell value is not empty then make it to the uterance phoneme values

@@ -32,7 +32,7 @@ Partial Public Class Analysis_Form
         ' row is the blank entry row when adding rows is enabled.
         For x = 1 To noRows1 - 1
 
-            TestWord = CType(ClustersDataGridView.Rows(indexword).Cells(0).Value, String)
+            TestWord = ClustersDataGridView.Rows(indexword).Cells(0).Value
 
             CountWordinitial = 0
             WordPointer = 0
@@ -41,7 +41,7 @@ Partial Public Class Analysis_Form
 
             For q = 1 To Form1.noRows - 1 'Go through the entire spread sheet containing the words
 
-                NextWord = CType(Form1.DataGridView1.Rows(WordPointer).Cells(0).Value, String)
+                NextWord = Form1.DataGridView1.Rows(WordPointer).Cells(0).Value
 
                 ' Words of one or two characters are never counted, even against a one-character
                 ' cluster.
@@ -64,7 +64,7 @@ Partial Public Class Analysis_Form
         WordPointer = 0
         For w = 1 To noRows1 - 1
 
-            TestWord = CType(ClustersDataGridView.Rows(indexword).Cells(0).Value, String)
+            TestWord = ClustersDataGridView.Rows(indexword).Cells(0).Value
 
             CountWordfinal = 0
             WordPointer = 0
@@ -73,7 +73,7 @@ Partial Public Class Analysis_Form
 
             For s = 1 To Form1.noRows - 1 'Go through the entire spread sheet containing the words
 
-                NextWord = CType(Form1.DataGridView1.Rows(WordPointer).Cells(0).Value, String)
+                NextWord = Form1.DataGridView1.Rows(WordPointer).Cells(0).Value
 
                 If Len(NextWord) > 2 Then
 
@@ -255,18 +255,18 @@ Partial Public Class Analysis_Form
 
         For noColumns = 1 To 2
             ListCounter = 0 ' Reset pointer to list to start of word list again.
-            For count = 1 To CInt(noRows)
+            For count = 1 To noRows
                 If TypeName(Form1.DataGridView1.Rows(ListCounter).Cells(ColumnCounter).Value) = "DBNull" Then
 
                 Else
 
-                    Word_CheckIfSyllableBoundariesDefined = CType(Form1.DataGridView1.Rows(ListCounter).Cells(ColumnCounter).Value, String)
+                    Word_CheckIfSyllableBoundariesDefined = Form1.DataGridView1.Rows(ListCounter).Cells(ColumnCounter).Value
                     Call CheckIfSyllableBoundariesDefined() 'Call the sub to check if syllable_boundaries exist and place the result in SyllableBoundariesDefined
                     If SyllableBoundariesDefined = True Then GoTo Nextrecord
                     If SyllableBoundariesDefined = False Then
 
 
-                        Word_FilterDipthongs_2 = CType(Form1.DataGridView1.Rows(ListCounter).Cells(ColumnCounter).Value, String)
+                        Word_FilterDipthongs_2 = Form1.DataGridView1.Rows(ListCounter).Cells(ColumnCounter).Value
                         Call FilterDiphthongs_2()
                         If NumberVowels_FilterDiphthongs_2 > 1 Then 'No need to add syllable boundaries if the word only has one vowel.
                             TargetWord_GetCV_Value_2 = FilteredWord
@@ -392,11 +392,11 @@ Nextrecord:
         Onset = Mid(FilteredWord, PositionofFollowingVowel - ClusterElements, ClusterElements)
 
         For q = 1 To NInitialClustersRows
-            NextEntry = CStr(SelectedLanguage_Phonemes.Rows(Counter).Cells(0).Value)
+            NextEntry = SelectedLanguage_Phonemes.Rows(Counter).Cells(0).Value
             If TypeName(SelectedLanguage_Phonemes.Rows(Counter).Cells(1).Value) = "DBNull" Then
                 PreferredPosition = ""
             Else
-                PreferredPosition = CStr(SelectedLanguage_Phonemes.Rows(Counter).Cells(1).Value)
+                PreferredPosition = SelectedLanguage_Phonemes.Rows(Counter).Cells(1).Value
 
             End If
             ' A single consonant is kept as an onset only if its row holds "x" in column 1.
@@ -427,7 +427,7 @@ Nextrecord:
 
 
         For q = 1 To NInitialClustersRows
-            NextEntry = CStr(InitialClustersDataGridview.Rows(Counter).Cells(0).Value)
+            NextEntry = InitialClustersDataGridview.Rows(Counter).Cells(0).Value
             If Onset = NextEntry Then
                 ClusterMatchFound = True
                 ' The whole cluster moves to the next syllable. For "astra" with vowels at 1 and 5
@@ -556,19 +556,19 @@ Nextrecord:
         total = 0
         totalo = 0
         For q = 1 To noRows - 1
-            test = CType(IPA_DefsDataGridView.Rows(indexword).Cells(0).Value, String)
+            test = IPA_DefsDataGridView.Rows(indexword).Cells(0).Value
 
             earlycount = 0 'Reset pointer
 
             For r = 1 To noRows4 - 1
-                total = CType(ClustersDataGridView.Rows(earlycount).Cells(3).Value, Integer)
-                c = CType(ClustersDataGridView.Rows(earlycount).Cells(0).Value, String)
+                total = ClustersDataGridView.Rows(earlycount).Cells(3).Value
+                c = ClustersDataGridView.Rows(earlycount).Cells(0).Value
                 z = Len(test)
                 tlen = 1
                 ' gpos and gpos2 are re-read for every cluster, so subtractions accumulate. A
                 ' count of 20 with initial clusters st=6 and sp=3 ends at 20 - 6 - 3 = 11.
-                gpos = CType(IPA_DefsDataGridView.Rows(indexword).Cells(3).Value, Integer)
-                gpos2 = CType(IPA_DefsDataGridView.Rows(indexword).Cells(4).Value, Integer)
+                gpos = IPA_DefsDataGridView.Rows(indexword).Cells(3).Value
+                gpos2 = IPA_DefsDataGridView.Rows(indexword).Cells(4).Value
                 For t = 1 To Len(c)
                     targetstring = Mid(c, tlen, z)
 
@@ -600,16 +600,16 @@ Nextrecord:
         earlycount = 0
 
         For q = 1 To noRows - 1
-            test = CType(IPA_DefsDataGridView.Rows(indexword).Cells(0).Value, String)
+            test = IPA_DefsDataGridView.Rows(indexword).Cells(0).Value
             earlycount = 0 'Reset pointer
 
             For r = 1 To noRows4 - 1
-                total = CType(ClustersDataGridView.Rows(earlycount).Cells(4).Value, Integer)
-                c = CType(ClustersDataGridView.Rows(earlycount).Cells(0).Value, String)
+                total = ClustersDataGridView.Rows(earlycount).Cells(4).Value
+                c = ClustersDataGridView.Rows(earlycount).Cells(0).Value
                 z = Len(test)
                 tlen = 1
-                gpos = CType(IPA_DefsDataGridView.Rows(indexword).Cells(5).Value, Integer)
-                gpos2 = CType(IPA_DefsDataGridView.Rows(indexword).Cells(4).Value, Integer)
+                gpos = IPA_DefsDataGridView.Rows(indexword).Cells(5).Value
+                gpos2 = IPA_DefsDataGridView.Rows(indexword).Cells(4).Value
 
                 For t = 1 To Len(c)
                     targetstring = Mid(c, tlen, z)
@@ -643,18 +643,18 @@ Nextrecord:
         earlycount = 0
 
         For q = 1 To noRows - 1
-            test = CType(IPA_DefsDataGridView.Rows(indexword).Cells(0).Value, String)
+            test = IPA_DefsDataGridView.Rows(indexword).Cells(0).Value
             earlycount = 0 'Reset pointer
             For r = 1 To noRows4 - 1
-                total = CType(ClustersDataGridView.Rows(earlycount).Cells(3).Value, Integer)
-                totalo = CType(ClustersDataGridView.Rows(earlycount).Cells(4).Value, Integer)
-                c = CType(ClustersDataGridView.Rows(earlycount).Cells(0).Value, String)
+                total = ClustersDataGridView.Rows(earlycount).Cells(3).Value
+                totalo = ClustersDataGridView.Rows(earlycount).Cells(4).Value
+                c = ClustersDataGridView.Rows(earlycount).Cells(0).Value
                 z = Len(test)
                 tlen = 1
                 ' testpos is read once per cluster, so a phoneme occurring twice in one cluster is
                 ' subtracted only once for that cluster. Column 6 loses the initial and final
                 ' counts together, e.g. 30 - (6 + 2) = 22.
-                testpos = CType(IPA_DefsDataGridView.Rows(indexword).Cells(6).Value, Integer)
+                testpos = IPA_DefsDataGridView.Rows(indexword).Cells(6).Value
 
                 For t = 1 To Len(c)
                     targetstring = Mid(c, tlen, z)
@@ -706,7 +706,7 @@ Nextrecord:
         For h = 1 To wListEntries - 1 'Going through the word list one word at a time and a two for loops = count of word length and count of characters and within that loop the first ir = total words analysed and second
 
 
-            CurrentWord = CType(Form1.DataGridView1.Rows(count1).Cells(0).Value, String)
+            CurrentWord = Form1.DataGridView1.Rows(count1).Cells(0).Value
             length1 = Len(CurrentWord)
 
             w1 = ""
@@ -726,8 +726,8 @@ Nextrecord:
                     ' match. When several rows match, the last one wins, and a character that is
                     ' not listed adds nothing.
                     If Character = CType(IPA_DefsDataGridView.Rows(vListPointer).Cells(0).Value, String) Then
-                        MaskChar = CType(IPA_DefsDataGridView.Rows(vListPointer).Cells(1).Value, String)
-                        RealChar = CType(IPA_DefsDataGridView.Rows(vListPointer).Cells(1).Value, String)
+                        MaskChar = IPA_DefsDataGridView.Rows(vListPointer).Cells(1).Value
+                        RealChar = IPA_DefsDataGridView.Rows(vListPointer).Cells(1).Value
 
                     End If
                     vListPointer = vListPointer + 1

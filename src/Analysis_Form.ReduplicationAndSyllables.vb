@@ -47,8 +47,8 @@ Partial Public Class Analysis_Form
         ReduplicationCounter_Total = 0
         SegOne = 0
         RowNumber_SyllableCounter = 0
-        ' Rows 0 through count-2 are read. RowNumber_SyllableCounter must follow Rx because SyllableCounter reads
-        ' the row it points to.
+        ' Rows 0 through count-2 are read. RowNumber_SyllableCounter must follow Rx because
+        ' SyllableCounter reads the row it points to.
         For Rx = 1 To DataGridView1RowCount - 1
             SyllableCounter()
             ReduplicationCounter = 0
@@ -114,8 +114,8 @@ Partial Public Class Analysis_Form
         ConsonantHarmonyCounter_V_Inclusive = 0
         NumberOfPreboundaryConsonants_Harmonized_Consonants = 0
         NumberOfHarmonizedVowels_Inclusive = 0
-        ' Reset because the first pass left RowNumber_SyllableCounter past the last row and SyllableCounter reads
-        ' it.
+        ' Reset because the first pass left RowNumber_SyllableCounter past the last row and
+        ' SyllableCounter reads it.
         RowNumber_SyllableCounter = 0
         For Ry = 1 To DataGridView1RowCount - 1
             TargetWord_2 = Form1.DataGridView1.Rows(RowNumber_SyllableCounter).Cells(0).Value
@@ -214,8 +214,8 @@ Partial Public Class Analysis_Form
         StatisticsDataGridView.Rows(14).Cells(2).Value = FormatPercent(FreqHarmonizedConsMonoSyl)
     End Sub
     ''' <summary>
-    ''' Copies column 2 of row RowNumber_SyllableBoundaryFilter into FilteredCV without its dots, e.g. "ab.c" becomes "abc";
-    ''' an empty cell gives "".
+    ''' Copies column 2 of row RowNumber_SyllableBoundaryFilter into FilteredCV without its dots,
+    ''' e.g. "ab.c" becomes "abc"; an empty cell gives "".
     ''' </summary>
     Public Sub SyllableBoundaryFilter()
         '////////////////////////////////////////////////////////////
@@ -236,8 +236,8 @@ Partial Public Class Analysis_Form
         Next I
     End Sub
     ''' <summary>
-    ''' Counts the dots in column 1 of row RowNumber_BoundaryCounter when Sender is "SyllableExtractor", otherwise in
-    ''' column 0. The syllable count is BoundaryCount + 1.
+    ''' Counts the dots in column 1 of row RowNumber_BoundaryCounter when Sender is
+    ''' "SyllableExtractor", otherwise in column 0. The syllable count is BoundaryCount + 1.
     ''' </summary>
     Public Sub BoundaryCounter()
         Dim LengthOfTargetWord As Integer

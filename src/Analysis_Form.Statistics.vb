@@ -134,8 +134,8 @@ Partial Public Class Analysis_Form
 
         RowNumber_SyllableBoundaryFilter = 0
         For Reading = 1 To DataGridViewCount - 1
-            ' FilteredCV is read straight after SyllableBoundaryFilter, while RowNumber_SyllableBoundaryFilter points at
-            ' the current row.
+            ' FilteredCV is read straight after SyllableBoundaryFilter, while
+            ' RowNumber_SyllableBoundaryFilter points at the current row.
             SyllableBoundaryFilter()
             ' Only the first three letters decide an initial cluster, so a word shorter than three
             ' letters never matches.

@@ -2,9 +2,9 @@ Partial Public Class Analysis_Form
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Sets TargetandUtteranceDefined_TrueFalse for row RowNumber_TargetandUtteranceDefined of the word list: True only when
-    ''' both the utterance (column 0) and the target (column 1) are defined, by the test
-    ''' ErrorChecker makes (not DBNull, "" or " ").
+    ''' Sets TargetandUtteranceDefined_TrueFalse for row RowNumber_TargetandUtteranceDefined of the
+    ''' word list: True only when both the utterance (column 0) and the target (column 1) are
+    ''' defined, by the test ErrorChecker makes (not DBNull, "" or " ").
     ''' </summary>
     Public Sub TargetandUtteranceDefined()
         TargetandUtteranceDefined_TrueFalse = True

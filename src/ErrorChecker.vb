@@ -1,11 +1,11 @@
 Public Class ErrorChecker
     Dim ErrorMsgString As String = ""
     Dim TargetandUtteranceCheckerRunning As Boolean
-    Dim IPACheckerRuuning As Boolean
+    Dim IPACheckerRunning As Boolean
     Dim UtteranceNotDefined As Boolean
     Dim TargetNotDefined As Boolean
     Dim NonIPACharFound As Boolean
-    Dim RowNo18 As Integer
+    Dim RowNumber_TargetandUtteranceDefined As Integer
     Dim currentRow As Integer
     Dim currentCol As Integer
     Dim SearchChar As String
@@ -30,9 +30,9 @@ Public Class ErrorChecker
     End Sub
 
     Public Sub BeginErrorChecking()
-        RowNo18 = 0
+        RowNumber_TargetandUtteranceDefined = 0
         TargetandUtteranceCheckerRunning = True
-        IPACheckerRuuning = False
+        IPACheckerRunning = False
         ' Button3 skips the whole current phase, so its caption is changed to match that phase.
         Button3.Text = "Ignore All Missing Target/Utterance"
         Button3.Update()
@@ -46,40 +46,39 @@ Public Class ErrorChecker
         While EndMeNow2 = False
             UtteranceNotDefined = False
             TargetNotDefined = False
-            ' RowNo18 is kept between calls, so Change and Ignore resume after the flagged row
-            ' instead of restarting at row 0.
-            If RowNo18 <= NumberOfRows Then
+            ' RowNumber_TargetandUtteranceDefined is kept between calls, so Change and Ignore
+            ' resume after the flagged row instead of restarting at row 0.
+            If RowNumber_TargetandUtteranceDefined <= NumberOfRows Then
                 'Utterance Defined Check
-                If TypeName(Form1.DataGridView1.Rows(RowNo18).Cells(0).Value) = "DBNull" Then
+                If TypeName(Form1.DataGridView1.Rows(RowNumber_TargetandUtteranceDefined).Cells(0).Value) = "DBNull" Then
                     UtteranceNotDefined = True
-                ElseIf Form1.DataGridView1.Rows(RowNo18).Cells(0).Value = "" Or Form1.DataGridView1.Rows(RowNo18).Cells(0).Value = " " Then
+                ElseIf Form1.DataGridView1.Rows(RowNumber_TargetandUtteranceDefined).Cells(0).Value = "" Or Form1.DataGridView1.Rows(RowNumber_TargetandUtteranceDefined).Cells(0).Value = " " Then
                     UtteranceNotDefined = True
-                ElseIf Len(Form1.DataGridView1.Rows(RowNo18).Cells(0).Value) < 1 Then
+                ElseIf Len(Form1.DataGridView1.Rows(RowNumber_TargetandUtteranceDefined).Cells(0).Value) < 1 Then
                     UtteranceNotDefined = True
                 End If
                 'Target Defined Check
-                If TypeName(Form1.DataGridView1.Rows(RowNo18).Cells(1).Value) = "DBNull" Then
+                If TypeName(Form1.DataGridView1.Rows(RowNumber_TargetandUtteranceDefined).Cells(1).Value) = "DBNull" Then
                     TargetNotDefined = True
-                ElseIf Form1.DataGridView1.Rows(RowNo18).Cells(1).Value = "" Or Form1.DataGridView1.Rows(RowNo18).Cells(1).Value = " " Then
+                ElseIf Form1.DataGridView1.Rows(RowNumber_TargetandUtteranceDefined).Cells(1).Value = "" Or Form1.DataGridView1.Rows(RowNumber_TargetandUtteranceDefined).Cells(1).Value = " " Then
                     TargetNotDefined = True
-                ElseIf Len(Form1.DataGridView1.Rows(RowNo18).Cells(1).Value) < 1 Then
+                ElseIf Len(Form1.DataGridView1.Rows(RowNumber_TargetandUtteranceDefined).Cells(1).Value) < 1 Then
                     TargetNotDefined = True
                 End If
                 'Jump out of loop if error found:
                 If TargetNotDefined = True Or UtteranceNotDefined = True Then
                     EndMeNow2 = True
                 End If
-                ' This runs after an error is found, leaving RowNo18 one past the flagged row.
-                ' That makes RowNo18 the 1-based row number shown, and RowNo18 - 1 the row to
-                ' edit.
-                RowNo18 += 1
+                ' This runs after an error is found, leaving the row number one past the flagged
+                ' row. That makes it the 1-based row number shown, and one less the row to edit.
+                RowNumber_TargetandUtteranceDefined += 1
             Else
                 EndMeNow2 = True
             End If
         End While
-        ' RowNo18 can only stay within range when the loop stopped on an error. A clean pass goes
-        ' straight to the character check.
-        If RowNo18 <= NumberOfRows Then
+        ' The row number can only stay within range when the loop stopped on an error. A clean
+        ' pass goes straight to the character check.
+        If RowNumber_TargetandUtteranceDefined <= NumberOfRows Then
             Response()
         Else
             StartCheckForNonIPACharacters_PreEvents()
@@ -89,7 +88,7 @@ Public Class ErrorChecker
         currentRow = 0
         currentCol = 0
         TargetandUtteranceCheckerRunning = False
-        IPACheckerRuuning = True
+        IPACheckerRunning = True
         Button3.Text = "Ignore All IPA Character Errors"
         Button3.Update()
         CheckForNonIPAChars_ErrorChecker() 'begin Error Checking
@@ -98,25 +97,25 @@ Public Class ErrorChecker
         ClearTextBoxesandLabels()
         If UtteranceNotDefined = True Or TargetNotDefined = True Then
             If UtteranceNotDefined = True And TargetNotDefined = True Then
-                ErrorMsgString = "An error was found in row number " & CStr(RowNo18) & ".  Neither the target nor the utterance were defined.  Please enter your correction."
+                ErrorMsgString = "An error was found in row number " & CStr(RowNumber_TargetandUtteranceDefined) & ".  Neither the target nor the utterance were defined.  Please enter your correction."
                 TextBox1.BackColor = Color.Yellow
                 Label1.ForeColor = Color.Red
                 TextBox2.BackColor = Color.Yellow
                 Label2.ForeColor = Color.Red
                 TextBox1.Select()
             ElseIf UtteranceNotDefined = True And TargetNotDefined = False Then
-                ErrorMsgString = "An error was found in row number " & CStr(RowNo18) & ".  The utterance was not defined.  Please enter your correction."
+                ErrorMsgString = "An error was found in row number " & CStr(RowNumber_TargetandUtteranceDefined) & ".  The utterance was not defined.  Please enter your correction."
                 ' The defined half of the row is shown alongside the missing half, which the user
                 ' must type.
-                TextBox2.Text = Form1.DataGridView1.Rows(RowNo18 - 1).Cells(1).Value
+                TextBox2.Text = Form1.DataGridView1.Rows(RowNumber_TargetandUtteranceDefined - 1).Cells(1).Value
                 TextBox1.Select()
                 TextBox1.BackColor = Color.Yellow
                 Label1.ForeColor = Color.Red
             ElseIf TargetNotDefined = True And UtteranceNotDefined = False Then
-                ErrorMsgString = "An error was found in row number " & CStr(RowNo18) & ".  The target was not defined.  Please enter your correction."
+                ErrorMsgString = "An error was found in row number " & CStr(RowNumber_TargetandUtteranceDefined) & ".  The target was not defined.  Please enter your correction."
                 ' Only the missing cell is written back by Button1, so edits to this box are
                 ' discarded.
-                TextBox1.Text = Form1.DataGridView1.Rows(RowNo18 - 1).Cells(0).Value
+                TextBox1.Text = Form1.DataGridView1.Rows(RowNumber_TargetandUtteranceDefined - 1).Cells(0).Value
                 TextBox2.Select()
                 TextBox2.BackColor = Color.Yellow
                 Label2.ForeColor = Color.Red
@@ -162,7 +161,7 @@ Public Class ErrorChecker
         If currentRow <= NumberOfRows Then
             Response2()
         ElseIf currentRow > NumberOfRows And currentCol = 1 Then
-            IPACheckerRuuning = False
+            IPACheckerRunning = False
             ' The dialog closes before Analysis starts. The same order is used when Ignore All is
             ' chosen in this phase.
             Me.Close()
@@ -218,13 +217,13 @@ Public Class ErrorChecker
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If TargetandUtteranceCheckerRunning = True Then
             If TargetNotDefined = True Then
-                Form1.DataGridView1.Rows(RowNo18 - 1).Cells(1).Value = TextBox2.Text
+                Form1.DataGridView1.Rows(RowNumber_TargetandUtteranceDefined - 1).Cells(1).Value = TextBox2.Text
             End If
             If UtteranceNotDefined = True Then
-                Form1.DataGridView1.Rows(RowNo18 - 1).Cells(0).Value = TextBox1.Text
+                Form1.DataGridView1.Rows(RowNumber_TargetandUtteranceDefined - 1).Cells(0).Value = TextBox1.Text
             End If
             TargetandUtteranceDefined_ErrorChecker()
-        ElseIf IPACheckerRuuning = True Then
+        ElseIf IPACheckerRunning = True Then
             ' A corrected cell is not checked again, because the scan resumes at the next row.
             Form1.DataGridView1.Rows(currentRow - 1).Cells(currentCol).Value = TextBox2.Text
             CheckForNonIPAChars_ErrorChecker()
@@ -235,7 +234,7 @@ Public Class ErrorChecker
             ' Skipping the missing-field phase still runs the character check. Skipping the
             ' character phase goes straight to Analysis.
             StartCheckForNonIPACharacters_PreEvents()
-        ElseIf IPACheckerRuuning = True Then
+        ElseIf IPACheckerRunning = True Then
             Me.Close()
             Form1.Analysis()
         End If
@@ -243,18 +242,16 @@ Public Class ErrorChecker
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         If TargetandUtteranceCheckerRunning = True Then
             TargetandUtteranceDefined_ErrorChecker()
-        ElseIf IPACheckerRuuning = True Then
+        ElseIf IPACheckerRunning = True Then
             CheckForNonIPAChars_ErrorChecker()
         End If
     End Sub
 #End Region
     Sub SearchWithinWord()
-        Dim BaseCounter As Integer = 1
-        ' Mid is 1-based, so BaseCounter starts at 1 and advances once per character.
-        Dim theUtterance As String = CStr(Form1.DataGridView1.Rows(currentRow).Cells(currentCol).Value)
+        Dim theUtterance As String = Form1.DataGridView1.Rows(currentRow).Cells(currentCol).Value
         InvalidChars = ""
         For Each ch As Char In theUtterance
-            SearchChar = Mid(theUtterance, BaseCounter, 1)
+            SearchChar = ch
             CheckForValidChar()
             If NonIPACharFound = True Then
                 If InvalidChars = "" Then
@@ -263,7 +260,6 @@ Public Class ErrorChecker
                     InvalidChars = InvalidChars & ", " & SearchChar
                 End If
             End If
-            BaseCounter += 1
         Next
         ' CheckForValidChar leaves NonIPACharFound describing only the last character, so it is
         ' recomputed from the whole list. For "axb" with x and b unknown, InvalidChars is "x, b".

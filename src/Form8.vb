@@ -16,7 +16,6 @@ Public Class Form8
     ''' returning, which makes that order hold.
     ''' </summary>
     Dim MyDataGridViewPrinter As DataGridViewPrinter
-    Dim MyDataGridViewPrinter2 As DataGridViewPrinter
     ''' <summary>
     ''' Counts the page panels queued for PrintDocument1, cover sheet included; the speech sample
     ''' and word lists are not counted. It is also the page total for PrintDocument1, because each
@@ -52,7 +51,6 @@ Public Class Form8
     ''' it, so the vertical offset is always zero.
     ''' </summary>
     Dim page As Integer = 1
-    Dim maxPages As Integer = 0
     ''' <summary>
     ''' Running page count across the whole PrintDocument1 job, compared against TotalPages to
     ''' decide HasMorePages.
@@ -148,7 +146,6 @@ Public Class Form8
 
                         ' Reset so the job starts at slot 1 with a fresh page count.
                         page = 1
-                        maxPages = 0
                         PageNumber = 1
                         PanelNumber = 1
 
@@ -234,11 +231,8 @@ Public Class Form8
         ' follow it. Points scaled to hundredths of an inch put all three where the panel has them.
         e.Graphics.PageUnit = GraphicsUnit.Point
         e.Graphics.Transform = New Drawing2D.Matrix(0.72!, 0, 0, 0.72!, 0, 0)
-        Dim currentpage As Integer = page - 1
-        Dim NewPage As Boolean
-        Dim verticalOffset As Integer = currentpage * PrintDocument1.DefaultPageSettings.Bounds.Height
+        Dim verticalOffset As Integer = (page - 1) * PrintDocument1.DefaultPageSettings.Bounds.Height
         Dim SingleControl As System.Windows.Forms.Control
-        Dim SingleControl2 As System.Windows.Forms.Control
         TotalPages = NumberofCheckedBoxes
 
         Dim Height As Integer
@@ -258,7 +252,6 @@ Public Class Form8
                     ' Tag on Form3's and Form10's controls. The page height is e.PageBounds' (under
                     ' Mono DefaultPageSettings.Bounds is the margin bounds).
                     SingleControl.Tag = Int((SingleControl.Top + SingleControl.Height) / e.PageBounds.Height) + 1
-                    If SingleControl.Tag > maxPages Then maxPages = SingleControl.Tag
                 End If
             Next
         End If
@@ -364,8 +357,6 @@ Public Class Form8
             e.Graphics.DrawString(ExaminerLabelPrint, HeaderFont, Brushes.Black, 500, 25)
             HeaderFont.Dispose()
         End If
-
-        NewPage = False
 
         ' With three slots, pages 1 and 2 set HasMorePages and move to the next panel. Page 3
         ' finds 3 > 3 false and ends the job.

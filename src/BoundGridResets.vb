@@ -12,16 +12,15 @@ Friend Module BoundGridResets
         For Each source As BindingSource In container.Components.OfType(Of BindingSource)()
             Dim list As System.ComponentModel.IBindingList = TryCast(source.List, System.ComponentModel.IBindingList)
             If list Is Nothing Then Continue For
-            Dim bound As BindingSource = source
-            bound.RaiseListChangedEvents = False
+            source.RaiseListChangedEvents = False
             AddHandler list.ListChanged, Sub(sender As Object, e As System.ComponentModel.ListChangedEventArgs)
-                                             bound.RaiseListChangedEvents = True
+                                             source.RaiseListChangedEvents = True
                                              If e.ListChangedType = System.ComponentModel.ListChangedType.ItemChanged Then
-                                                 bound.ResetItem(e.NewIndex)
+                                                 source.ResetItem(e.NewIndex)
                                              Else
-                                                 bound.ResetBindings(True)
+                                                 source.ResetBindings(True)
                                              End If
-                                             bound.RaiseListChangedEvents = False
+                                             source.RaiseListChangedEvents = False
                                          End Sub
         Next
     End Sub

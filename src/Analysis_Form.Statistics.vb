@@ -433,7 +433,7 @@ Partial Public Class Analysis_Form
         ' NoWords counts every row read, including words left at 0 syllables, so the word
         ' percentages need not add up to 100%.
         NoWords = DataGridViewCount - 1
-        StatisticsDataGridView.Rows(15).Cells(1).Value = DataGridViewCount - 1
+        StatisticsDataGridView.Rows(15).Cells(1).Value = NoWords
 
         If TotalSyllables > 0 Then
             FreqOneSylWords = OneSylWords / NoWords

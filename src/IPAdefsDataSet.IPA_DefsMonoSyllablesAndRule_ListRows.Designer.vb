@@ -7,29 +7,16 @@ Partial Public Class IPAdefsDataSet
     Partial Public Class IPA_DefsRow
         Inherits Global.System.Data.DataRow
         
-        ''' <summary>
-        ''' DebuggerNonUserCode makes the debugger step over these accessors when Just My Code is
-        ''' on.
-        ''' </summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property Medial() As String
             Get
                 Try 
-                    ' CType of a DBNull to String throws InvalidCastException. The catch turns
-                    ' that into a StrongTypingException and keeps the cast error as its inner
-                    ' exception. Call IsMedialNull first when the column may be empty.
                     Return CType(Me(Me.tableIPA_Defs.MedialColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    ' The message uses the column and table display names ('Medial', 'IPA Defs'),
-                    ' not the property or class names. For example, 'Sub I' below is the Sub_I
-                    ' property.
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Medial' in table 'IPA Defs' is DBNull.", e)
                 End Try
             End Get
             Set
-                ' The assignment goes through the DataRow indexer, which raises the table's
-                ' column-change events and throws if the column rejects the value. To clear the
-                ' value, use SetMedialNull, because this setter only takes a String.
                 Me(Me.tableIPA_Defs.MedialColumn) = value
             End Set
         End Property
@@ -52,7 +39,6 @@ Partial Public Class IPAdefsDataSet
         Public Property Total() As String
             Get
                 Try 
-                    ' Total is read as a String, unlike the Integer cluster counts.
                     Return CType(Me(Me.tableIPA_Defs.TotalColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Total' in table 'IPA Defs' is DBNull.", e)
@@ -67,16 +53,12 @@ Partial Public Class IPAdefsDataSet
         Public Property ClustersI() As Integer
             Get
                 Try 
-                    ' CType of DBNull to Integer throws instead of giving 0, so an unset cluster
-                    ' count never reads as zero. Check IsClustersINull before reading.
                     Return CType(Me(Me.tableIPA_Defs.ClustersIColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ClustersI' in table 'IPA Defs' is DBNull.", e)
                 End Try
             End Get
             Set
-                ' The setter takes an Integer, so a count can be set to 0. Only SetClustersINull
-                ' returns it to DBNull.
                 Me(Me.tableIPA_Defs.ClustersIColumn) = value
             End Set
         End Property
@@ -167,8 +149,6 @@ Partial Public Class IPAdefsDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsIPANull() As Boolean
-            ' True only for DBNull. An empty string stored in the column counts as a value and
-            ' gives False.
             Return Me.IsNull(Me.tableIPA_Defs.IPAColumn)
         End Function
         
@@ -204,8 +184,6 @@ Partial Public Class IPAdefsDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetMedialNull()
-            ' After this the Medial getter throws StrongTypingException until a string is assigned
-            ' again.
             Me(Me.tableIPA_Defs.MedialColumn) = Global.System.Convert.DBNull
         End Sub
         
@@ -309,9 +287,6 @@ Partial Public Class IPAdefsDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            ' Caches the owning table under its typed class, so each accessor reaches its column
-            ' objects without casting again. The CType throws if the builder belongs to a table of
-            ' another type.
             Me.tableMonoSyllables = CType(Me.Table,MonoSyllablesDataTable)
         End Sub
         
@@ -332,9 +307,6 @@ Partial Public Class IPAdefsDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property ID() As String
             Get
-                ' ID has no Try/Catch and no IsIDNull or SetIDNull pair. A DBNull here surfaces as
-                ' a bare InvalidCastException rather than a StrongTypingException, and this row
-                ' gives no way to test for it first.
                 Return CType(Me(Me.tableMonoSyllables.IDColumn),String)
             End Get
             Set
@@ -344,14 +316,11 @@ Partial Public Class IPAdefsDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Function IsSyllable_TypeNull() As Boolean
-            ' True only for DBNull; an empty Syllable Type string gives False.
             Return Me.IsNull(Me.tableMonoSyllables.Syllable_TypeColumn)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub SetSyllable_TypeNull()
-            ' After this the Syllable_Type getter throws StrongTypingException until a string is
-            ' assigned again.
             Me(Me.tableMonoSyllables.Syllable_TypeColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
@@ -360,17 +329,11 @@ Partial Public Class IPAdefsDataSet
     Public Class Rule_ListRow
         Inherits Global.System.Data.DataRow
         
-        ''' <summary>
-        ''' Every accessor below reads its column through this field, so the constructor must set it
-        ''' first.
-        ''' </summary>
         Private tableRule_List As Rule_ListDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            ' Caches the typed table as in MonoSyllablesRow; the CType throws if the row belongs
-            ' to a table of another type.
             Me.tableRule_List = CType(Me.Table,Rule_ListDataTable)
         End Sub
         
@@ -433,8 +396,6 @@ Partial Public Class IPAdefsDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property ID() As String
             Get
-                ' As with the MonoSyllables ID, there is no DBNull guard here, so a missing ID
-                ' throws InvalidCastException directly.
                 Return CType(Me(Me.tableRule_List.IDColumn),String)
             End Get
             Set
@@ -490,8 +451,6 @@ Partial Public Class IPAdefsDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            ' Caches the typed table for the accessors; the CType throws if the row belongs to a
-            ' table of another type.
             Me.tableSpeech_Sample = CType(Me.Table,Speech_SampleDataTable)
         End Sub
         
@@ -501,8 +460,6 @@ Partial Public Class IPAdefsDataSet
                 Try 
                     Return CType(Me(Me.tableSpeech_Sample.UtteranceColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    ' A row with no utterance stored throws here instead of returning an empty
-                    ' string.
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Utterance' in table 'Speech_Sample' is DBNull.", e)
                 End Try
             End Get
@@ -531,8 +488,6 @@ Partial Public Class IPAdefsDataSet
                 Try 
                     Return CType(Me(Me.tableSpeech_Sample._CV_sColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    ' The column behind _CV_s is named 'CV's', which is the name this message
-                    ' reports.
                     Throw New Global.System.Data.StrongTypingException("The value for column 'CV's' in table 'Speech_Sample' is DBNull.", e)
                 End Try
             End Get
@@ -645,8 +600,6 @@ Partial Public Class IPAdefsDataSet
                 Try 
                     Return CType(Me(Me.tableSpeech_Sample.Syllables_Glottal_StopsColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    ' The two literals join into one message ending "is DBNull."; the break is
-                    ' only a line wrap.
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Syllables Glottal Stops' in table 'Speech_Sample' is "& _ 
                             "DBNull.", e)
                 End Try
@@ -702,8 +655,6 @@ Partial Public Class IPAdefsDataSet
         Public Property Comments() As String
             Get
                 Try 
-                    ' A comment left as DBNull throws on read. An empty string, by contrast, is a
-                    ' value that reads back normally.
                     Return CType(Me(Me.tableSpeech_Sample.CommentsColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Comments' in table 'Speech_Sample' is DBNull.", e)
@@ -720,8 +671,6 @@ Partial Public Class IPAdefsDataSet
                 Try 
                     Return CType(Me(Me.tableSpeech_Sample.Illegal_Syllable_ShapeColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    ' "DBNul" and "l." join to "DBNull.", so the split inside the word leaves the
-                    ' message unchanged.
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Illegal Syllable Shape' in table 'Speech_Sample' is DBNul"& _ 
                             "l.", e)
                 End Try
@@ -737,7 +686,6 @@ Partial Public Class IPAdefsDataSet
                 Try 
                     Return CType(Me(Me.tableSpeech_Sample.Omission_EpenthesisColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    ' Appending the empty literal leaves the message unchanged.
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Omission Epenthesis' in table 'Speech_Sample' is DBNull."& _ 
                             "", e)
                 End Try

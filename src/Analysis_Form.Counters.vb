@@ -5,10 +5,6 @@ Partial Public Class Analysis_Form
 
     'Required by the Windows Form Designer
 
-    ''' <summary>
-    ''' Only CVType is reachable from other classes; the fields below declared with Dim are private
-    ''' to the form. All start at zero or empty for each new form instance.
-    ''' </summary>
     Public CVType As String = "" 'variables set at form level
     Dim NoC As Integer = 0
     Dim NoV As Integer = 0
@@ -53,10 +49,6 @@ Partial Public Class Analysis_Form
     Dim FreqHarmonizedConsMonoSyl As Decimal = 0.0
     Dim FreqHarmonizedVowel As Decimal = 0.0
     Dim NumberofSyllables As Integer = 0
-    ''' <summary>
-    ''' VB names are case-insensitive, so inside any event handler whose parameter is sender, that
-    ''' parameter hides this field.
-    ''' </summary>
     Dim Sender As String = ""
     Dim NumberVowels_FilterDiphthongs_2 As Integer = 0
     Dim RowNumber_TargetandUtteranceDefined As Integer = 0
@@ -71,11 +63,7 @@ Partial Public Class Analysis_Form
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' Finally guarantees the base form is disposed even if disposing the component container
-        ' throws.
         Try
-            ' components is Nothing when the designer added no components, and disposing is False
-            ' when called from a finalizer, where managed objects must not be touched.
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If

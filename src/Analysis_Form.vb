@@ -34,21 +34,9 @@ Partial Public Class Analysis_Form
     Friend WithEvents HarmonyTypeDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents EpenthesisDeletionDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
 
-    ''' <summary>
-    ''' String fields start as Nothing, not as an empty string. Len and the &amp; operator treat
-    ''' Nothing as empty, but calling a String method on it throws NullReferenceException.
-    ''' </summary>
     Public FilteredCV As String
-    ''' <summary>
-    ''' Integer fields start at 0, and DataGridView row indices are zero-based, so when these serve
-    ''' as row indices a 0 names the first row rather than meaning unset.
-    ''' </summary>
     Public RowNumber_SyllableBoundaryFilter As Integer
     Public RowNumber_BoundaryCounter As Integer
-    ''' <summary>
-    ''' This field is Public, so code outside the form can read or overwrite it, and its value stays
-    ''' until it is set again.
-    ''' </summary>
     Public syllables As Integer
     Public BoundaryCount As Integer
     Private Utterance_BoundaryCounter_2 As String
@@ -69,18 +57,11 @@ Partial Public Class Analysis_Form
     Private PositionofPrecedingVowel As Integer
     Private PositionofFollowingVowel As Integer
     Private DistanceBetweenVowels As Integer
-    ''' <summary>
-    ''' DataGridView is a class, so this field holds a reference to an existing grid, not a copy.
-    ''' Rows edited through it change that grid as it is shown.
-    ''' </summary>
     Private CurrentDatagridview As System.Windows.Forms.DataGridView
     Private Syllable_SyllableShape As String
     Private Onset As String
     Private ClusterElements As Integer
     Private ClusterMatchFound As Boolean
-    ''' <summary>
-    ''' This field points at an existing grid in the same way as CurrentDatagridview.
-    ''' </summary>
     Private CurrentDataGridView_OrderedRuleList As System.Windows.Forms.DataGridView
     Private ColumnNumber_CurrentDataTable As Integer
     Private ColumnNumber_FilterRuleList As Integer

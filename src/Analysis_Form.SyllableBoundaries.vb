@@ -509,7 +509,6 @@ Nextrecord:
 
 
                 StartCharPos = StartCharPos + 1
-                pointer = pointer + 1
             End If
 
         Next
